@@ -1,0 +1,54 @@
+Partial Class form_general
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents PAN_NOTE As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents KryptonBorderEdge11 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton6 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonColorButton1 As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Friend WithEvents btnSavenote As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents rtbox As ComponentFactory.Krypton.Toolkit.KryptonRichTextBox
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge9 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton24 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnColorPrint As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Friend WithEvents KryptonButton8 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton23 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge10 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge12 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents btnNameChangeClose As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnEditEdit As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnGenCopy As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnGenOK As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnVygenerovano As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents btnEditOprava As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents panGenerator As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton10 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents chbMalaPismena As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chbVelkaPismena As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents tbDélkaHesla As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents chbBinarky As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chbSpecVelPis As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chbZaklZnaky As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chbCisla As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chbSpecZnaky As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chbSpecMalPis As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents btnEditPaste3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnEditPaste1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnEditPaste2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnEditCopy As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel24 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbEditPassword2 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents btnEditUložitZměny As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tbEditTitle As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents cbEditSection As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class form_general
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonManager1 As ComponentFactory.Krypton.Toolkit.KryptonManager
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge1 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge2 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents panFavorite As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents lbZáznamy As ComponentFactory.Krypton.Toolkit.KryptonTreeView
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel6 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbUrl As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbUsername As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel8 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbPassword As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel9 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbComment As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel11 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel10 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnDelete As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnNew As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop01 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonPaletteClassic As ComponentFactory.Krypton.Toolkit.KryptonPalette
+    Friend WithEvents KryptonButton11 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop08 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop07 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop06 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop05 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop04 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop03 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop02 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lbTempItems As System.Windows.Forms.ListBox
+    Friend WithEvents cbKategorieFilter As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents tbTitle As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents btnPřevést As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnMessage As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonButton13 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton14 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton16 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents GroupForm As System.Windows.Forms.Panel
+    Friend WithEvents btnBack As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonGroup1 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton19 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton18 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton17 As ComponentFactory.Krypton.Toolkit.KryptonButton
+End Class
