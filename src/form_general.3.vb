@@ -11,7 +11,7 @@ Partial Public Class form_general
         SecureAction()
 
         If tabNAV.SelectedPage.Name = "PAN_ABOUT" Then
-            If form_general.btnPortable.Visible Then
+            If Me.btnPortable.Visible Then
                 lblInternalID.Text = lblIDSource.Text & "-PTB"
             Else
                 lblInternalID.Text = lblIDSource.Text
@@ -20,7 +20,7 @@ Partial Public Class form_general
         ElseIf tabNAV.SelectedPage.Name = "PAN_GENERAL" Then
 
         ElseIf tabNAV.SelectedPage.Name = "PAN_FILE" Then
-            lblAktualPath.Text = ini.ReadString("DataPath", form_general.User, My.Application.Info.DirectoryPath & "\" & form_general.User)
+            lblAktualPath.Text = ini.ReadString("DataPath", Me.User, My.Application.Info.DirectoryPath & "\" & Me.User)
         ElseIf tabNAV.SelectedPage.Name = "PAN_PRINT" Then
             GenerovatVýpis_V3()
         ElseIf tabNAV.SelectedPage.Name = "PAN_NOTE" Then
@@ -33,7 +33,7 @@ Partial Public Class form_general
                     For Each e2 In zip
                         Try
                             e2.Extract(My.Application.Info.DirectoryPath, ExtractExistingFileAction.OverwriteSilently)
-                            form_general.inipass = New workIni.IniReader(My.Application.Info.DirectoryPath & "\pass.dll")
+                            Me.inipass = New workIni.IniReader(My.Application.Info.DirectoryPath & "\pass.dll")
 
                             Try
                                 rtbox.LoadFile(My.Application.Info.DirectoryPath & "\pri.nt")
@@ -85,17 +85,17 @@ Partial Public Class form_general
 
         ElseIf tabNAV.SelectedPage.Name = "PAN_HELP" Then
             KryptonBorderEdge7.Size = New Size(btnBack.Width + lblHelpTitle.Width, 3)
-            If form_general.HelpVsSearch = "Help" Then
-                WebBrowser2.Url = New System.Uri(form_general.OnlineHelpWebpage)
+            If Me.HelpVsSearch = "Help" Then
+                WebBrowser2.Url = New System.Uri(Me.OnlineHelpWebpage)
                 lblHelpTitle.Text = "Online nápověda"
             Else
                 lblHelpTitle.Text = "Hledání ikony online"
-                WebBrowser2.Url = New System.Uri("http://help.example/onlinehelp/gpc41_FIS.php?name=" & form_general.tbTitle.Text & " logo")
+                WebBrowser2.Url = New System.Uri("http://help.example/onlinehelp/gpc41_FIS.php?name=" & Me.tbTitle.Text & " logo")
 
             End If
 
         ElseIf tabNAV.SelectedPage.Name = "PAN_EDIT" Then
-            If form_general.btnPřevést.Visible Then
+            If Me.btnPřevést.Visible Then
                 btnEditOprava.Visible = True
             End If
             tbEditPassword2.Text = tbEditPassword.Text
@@ -105,18 +105,18 @@ Partial Public Class form_general
             Else
                 btnEditUložitZměny.Enabled = True
             End If
-            If form_general.btnNew.Text = "New" Then
-                form_general.btnNew.Text = ""
+            If Me.btnNew.Text = "New" Then
+                Me.btnNew.Text = ""
                 tbEditTitle.Text = ""
             Else
-                tbEditTitle.Text = form_general.tbTitle.Text
+                tbEditTitle.Text = Me.tbTitle.Text
             End If
 
             tbEditPassword2.Text = tbEditPassword.Text
             cbEditSection.Items.Clear()
 
-            For i As Integer = 0 To form_general.cbSection.Items.Count - 1
-                cbEditSection.Items.Add(form_general.cbSection.Items(i))
+            For i As Integer = 0 To Me.cbSection.Items.Count - 1
+                cbEditSection.Items.Add(Me.cbSection.Items(i))
 
             Next
         End If

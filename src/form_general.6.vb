@@ -558,27 +558,27 @@ Partial Public Class form_general
 
 
 
-        If form_general.lbTempItems.Items.Count = 0 Then
+        If Me.lbTempItems.Items.Count = 0 Then
             form_msgbox.lbl_caption.Text = "Upozornění"
             CType(form_msgbox.lbl_msgbox, Label).Text = "Nelze vytvořit výpis, protože neexistují žádné záznamy."
             CType(form_msgbox, Form).ShowDialog()
             Exit Sub
         End If
 
-        form_general.cbKategorieFilter.SelectedIndex = 0
+        Me.cbKategorieFilter.SelectedIndex = 0
 
         ' This value matches no real category, so the first item always gets a header row.
         Dim KategorieMinulá As String = "NeníNicTu35127"
         Dim i As Integer
 
-        For i = 0 To form_general.lbTempItems.Items.Count - 1
+        For i = 0 To Me.lbTempItems.Items.Count - 1
 
             ' A header is written only when the category differs from the previous item. Items of
             ' one category must therefore be adjacent in lbTempItems, or the header repeats.
-            If ZjistitCasti(form_general.lbTempItems.Items(i), 1) = KategorieMinulá Then
+            If ZjistitCasti(Me.lbTempItems.Items(i), 1) = KategorieMinulá Then
                 'pokračovat dál
             Else
-                KategorieMinulá = ZjistitCasti(form_general.lbTempItems.Items(i), 1)
+                KategorieMinulá = ZjistitCasti(Me.lbTempItems.Items(i), 1)
                 mojeData &= "<tr>
                           <td>&nbsp;</td>
                           <td></td>
@@ -592,7 +592,7 @@ Partial Public Class form_general
             End If
 
 
-            Dim NazevItemu As String = ZjistitCasti(form_general.lbTempItems.Items(i), 2)
+            Dim NazevItemu As String = ZjistitCasti(Me.lbTempItems.Items(i), 2)
 
             ' Name, username and password are always written. Expiry, comment and url follow only
             ' when their boxes are checked.
@@ -731,7 +731,7 @@ Partial Public Class form_general
         CType(form_msgbox.lbl_msgbox, Label).Text = "input"
         form_msgbox.tbTitle.Text = tbEditTitle.Text
         CType(form_msgbox, Form).ShowDialog()
-        tbEditTitleNew.Text = form_general.InputTemp
+        tbEditTitleNew.Text = Me.InputTemp
         tbEditTitle.Visible = False
         tbEditTitleNew.Visible = True
         btnNameChangeClose.Visible = True

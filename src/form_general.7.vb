@@ -8,7 +8,7 @@ Partial Public Class form_general
     Private Shared ReadOnly secureRng As New RNGCryptoServiceProvider()
 
     Private Sub btnEditOprava_Click(sender As Object, e As EventArgs) Handles btnEditOprava.Click
-        form_general.btnPřevést.Text = "Převést "
+        Me.btnPřevést.Text = "Převést "
         If My.Computer.Keyboard.ShiftKeyDown = True And panGenerator.Visible = False Then
 
             form_msgbox.lbl_caption.Text = "Jednorázově zpřístupněno"
@@ -20,28 +20,28 @@ Partial Public Class form_general
         End If
 
         Threading.Thread.Sleep(2500)
-        form_general.btnBackup.Visible = False
+        Me.btnBackup.Visible = False
         Refresh()
         btnEditOprava.Text = "Převádím..."
         btnEditUložitZměny.Enabled = False
         btnEditOprava.Enabled = False
         Refresh()
-        For i As Integer = 0 To form_general.tbTitle.Items.Count - 1
-            tbEditTitle.Text = form_general.tbTitle.Items(i)
+        For i As Integer = 0 To Me.tbTitle.Items.Count - 1
+            tbEditTitle.Text = Me.tbTitle.Items(i)
             Refresh()
             EncryptUsernamePassword()
             UložitZáznamNewName()
         Next
         btnEditOprava.Text = "Převedeno"
         btnEditOprava.Visible = False
-        form_general.btnPřevést.Visible = False
+        Me.btnPřevést.Visible = False
         tbEditTitle.Text = ""
         Refresh()
         form_msgbox.lbl_caption.Text = "Informace"
         form_msgbox.lbl_msgbox.Text = "Operace dokončena"
         form_msgbox.ShowDialog()
-        form_general.btnBack.Enabled = False
-        form_general.btnBack.Enabled = True
+        Me.btnBack.Enabled = False
+        Me.btnBack.Enabled = True
 
     End Sub
 

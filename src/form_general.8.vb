@@ -9,7 +9,7 @@ Partial Public Class form_general
         If rbVýchozí.Checked = True Then
             ' form_general.User goes through the default form instance. It matches Me.User only
             ' when this form is that instance.
-            tbNewPath.Text = My.Application.Info.DirectoryPath & "\" & form_general.User
+            tbNewPath.Text = My.Application.Info.DirectoryPath & "\" & Me.User
         End If
 
         Dim altpath As String = ""
@@ -18,7 +18,7 @@ Partial Public Class form_general
 
         Dim AreFilesCopying As Boolean = True
 
-        altpath = ini.ReadString("DataPath", form_general.User, My.Application.Info.DirectoryPath & "\" & form_general.User)
+        altpath = ini.ReadString("DataPath", Me.User, My.Application.Info.DirectoryPath & "\" & Me.User)
 
         ' This is an exact string match, so the same folder written with a trailing backslash or
         ' different case counts as a new location.
@@ -49,9 +49,9 @@ Partial Public Class form_general
             If form_msg_quest.ShowDialog = Windows.Forms.DialogResult.Yes Then
                 ' The path is saved before Application.Restart because the restart ends this
                 ' session.
-                ini.Write("DataPath", form_general.User, tbNewPath.Text)
+                ini.Write("DataPath", Me.User, tbNewPath.Text)
                 ' Reading the path back from the ini shows the value that was actually stored.
-                lblAktualPath.Text = ini.ReadString("DataPath", form_general.User, My.Application.Info.DirectoryPath & "\" & form_general.User)
+                lblAktualPath.Text = ini.ReadString("DataPath", Me.User, My.Application.Info.DirectoryPath & "\" & Me.User)
                 tbNewPath.Text = ""
 
                 form_msgbox.lbl_caption.Text = "Upozornění"
@@ -64,8 +64,8 @@ Partial Public Class form_general
                     ' the old location stays in use.
                     My.Computer.FileSystem.MoveFile(lblAktualPath.Text & "\passfile.gpc", tbNewPath.Text & "\passfile.gpc", True)
 
-                    ini.Write("DataPath", form_general.User, tbNewPath.Text)
-                    lblAktualPath.Text = ini.ReadString("DataPath", form_general.User, My.Application.Info.DirectoryPath & "\" & form_general.User)
+                    ini.Write("DataPath", Me.User, tbNewPath.Text)
+                    lblAktualPath.Text = ini.ReadString("DataPath", Me.User, My.Application.Info.DirectoryPath & "\" & Me.User)
                     tbNewPath.Text = ""
 
                     form_msgbox.lbl_caption.Text = "Upozornění"
@@ -106,8 +106,8 @@ Partial Public Class form_general
                 End If
 
                 If proceed = "OK" Then
-                    ini.Write("DataPath", form_general.User, tbNewPath.Text)
-                    lblAktualPath.Text = ini.ReadString("DataPath", form_general.User, My.Application.Info.DirectoryPath & "\" & form_general.User)
+                    ini.Write("DataPath", Me.User, tbNewPath.Text)
+                    lblAktualPath.Text = ini.ReadString("DataPath", Me.User, My.Application.Info.DirectoryPath & "\" & Me.User)
                     tbNewPath.Text = ""
 
                     form_msgbox.lbl_caption.Text = "Upozornění"
@@ -127,7 +127,7 @@ Partial Public Class form_general
 #Region "Možnosti záloh"
     Private Sub btnBackupOpen_Click(sender As Object, e As EventArgs) Handles btnBackupOpen.Click
         Try
-            Process.Start(My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\")
+            Process.Start(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
         Catch ex As Exception
             form_msgbox.lbl_caption.Text = "Chyba"
             form_msgbox.lbl_msgbox.Text = "Složku záloh souboru hesel se nepodařilo otevřít"
@@ -158,7 +158,7 @@ Partial Public Class form_general
         If form_msg_quest.ShowDialog = Windows.Forms.DialogResult.Yes Then
             Try
                 ' The backup is copied rather than moved, so it stays in the list after a restore.
-                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\" & SelectedFile, CestaKHeslům, True)
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\" & SelectedFile, CestaKHeslům, True)
                 form_msgbox.lbl_caption.Text = "Upozornění"
                 form_msgbox.lbl_msgbox.Text = "Operace byla úspěšně dokončena. Program bude restartován."
                 form_msgbox.ShowDialog()
@@ -198,7 +198,7 @@ Partial Public Class form_general
         form_msg_quest.lbl_msgboxQ.Text = "Chcete pokračovat?"
         If form_msg_quest.ShowDialog = Windows.Forms.DialogResult.Yes Then
             Try
-                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\" & SelectedFileDel)
+                My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\" & SelectedFileDel)
                 form_msgbox.lbl_caption.Text = "Informace"
                 form_msgbox.lbl_msgbox.Text = "Záloha souboru hesel smazána"
                 form_msgbox.ShowDialog()
@@ -224,8 +224,8 @@ Partial Public Class form_general
 
         ' CreateDirectory does nothing when the folder exists. It ensures GetFiles below never
         ' fails on a missing Backup folder, so an empty folder gives an empty list.
-        My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\")
-        Dim destFile As String = My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\"
+        My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
+        Dim destFile As String = My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\"
         Dim fileCount As Integer = My.Computer.FileSystem.GetFiles(destFile).Count
         For fileCounter As Integer = 1 To fileCount
             ' Only the file name is stored. Restore and delete rebuild the full path from the
@@ -274,7 +274,7 @@ Partial Public Class form_general
                         Try
                             ' This removes the previous import backup so the rename below has a
                             ' free name. If the file is missing, the error is ignored.
-                            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & form_general.User & "\backup-passfile.gpc")
+                            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & Me.User & "\backup-passfile.gpc")
                         Catch ex As Exception
                         End Try
 

@@ -13,7 +13,7 @@ Public Class form_login
         End If
 
 
-        If form_login.KryptonLabel2.Text = "Ověření hlavního hesla" Then
+        If Me.KryptonLabel2.Text = "Ověření hlavního hesla" Then
             btnBack.Visible = False
             Me.tbHesloProVstup.Text = ""
         End If
@@ -84,7 +84,7 @@ Public Class form_login
     End Sub
 
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
-        If form_login.KryptonLabel2.Text = "Ověření hlavního hesla" Then
+        If Me.KryptonLabel2.Text = "Ověření hlavního hesla" Then
             form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Tuto volbu nelze použít v režimu ověření hesla."
             form_msgbox.ShowDialog()
@@ -103,7 +103,7 @@ Public Class form_login
     End Sub
 
     Private Sub KryptonButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton13.Click
-        If form_login.KryptonLabel2.Text = "Ověření hlavního hesla" Then
+        If Me.KryptonLabel2.Text = "Ověření hlavního hesla" Then
             form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Ověření neproběhlo úspěšně. Program bude ukončen."
             form_msgbox.ShowDialog()

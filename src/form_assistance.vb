@@ -1,0 +1,3 @@
+Public Class form_assistance
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+End Class

@@ -1,0 +1,7 @@
+Partial Public Class form_general
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Sub CheckExpire()
+    End Sub
+
+End Class
