@@ -1,0 +1,79 @@
+Imports System.Collections.Concurrent
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs every test on one thread, where the program's default form instances live (My.Forms keeps them
+''' per thread), and starts the program there as its own start does.
+''' </summary>
+Module Program
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Thread
+
+    Public ReadOnly Property DataFolder As String = My.Application.Info.DirectoryPath
+
+    ''' <summary>Runs the body on the program's thread and passes on what it throws.</summary>
+    Sub Run(ByVal body As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(Sub()
+                                      For Each a In work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.IsBackground = True
+            uiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         done.Set()
+                     End Try
+                 End Sub)
+        done.Wait()
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>When the dialog next shows, acts on it as a person would.</summary>
+    Sub Answer(Of T As Form)(ByVal dialog As T, ByVal act As Action(Of T))
+        Dim handler As EventHandler = Nothing
+        handler = Sub()
+                      RemoveHandler dialog.Shown, handler
+                      dialog.BeginInvoke(act, dialog)
+                  End Sub
+        AddHandler dialog.Shown, handler
+    End Sub
+
+    ''' <summary>Closes the next message box and gives back its text.</summary>
+    Function NextMessage() As Func(Of String)
+        Dim text As String = Nothing
+        Answer(MyProject.Forms.form_msgbox, Sub(box)
+                                                text = box.lbl_msgbox.Text
+                                                box.KryptonButton1.PerformClick()
+                                            End Sub)
+        Return Function() text
+    End Function
+
+    ''' <summary>A first start in an empty data folder: the master password is set and the main window opens.</summary>
+    Function FirstStart(ByVal password As String) As form_general
+        MyProject.Forms.form_general = Nothing
+        Dim userFolder = Path.Combine(DataFolder, System.Security.Principal.WindowsIdentity.GetCurrent().Name.Split("\"c)(0))
+        If Directory.Exists(userFolder) And userFolder <> DataFolder Then Directory.Delete(userFolder, True)
+        File.Delete(Path.Combine(DataFolder, "pass.dll"))
+        File.Delete(Path.Combine(DataFolder, "prinote.dll"))
+        Answer(MyProject.Forms.form_login_create, Sub(dialog)
+                                                      dialog.tbPass1.Text = password
+                                                      dialog.tbPass2.Text = password
+                                                      dialog.KryptonButton1.PerformClick()
+                                                  End Sub)
+        Dim main = MyProject.Forms.form_general
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+End Module
