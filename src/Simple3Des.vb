@@ -26,14 +26,13 @@ Public NotInheritable Class Simple3Des
 
     ''' <summary>Any text that is not cipher text of this key throws a CryptographicException.</summary>
     Public Function DecryptData(ByVal encryptedtext As String) As String
-        Dim encryptedBytes As Byte()
         Try
-            encryptedBytes = Convert.FromBase64String(encryptedtext)
-        Catch ex As FormatException
+            Dim encryptedBytes As Byte() = Convert.FromBase64String(encryptedtext)
+            If encryptedBytes.Length = 0 Then Throw New CryptographicException("No cipher text.")
+            Dim plainBytes As Byte() = TripleDes.CreateDecryptor().TransformFinalBlock(encryptedBytes, 0, encryptedBytes.Length)
+            Return System.Text.Encoding.Unicode.GetString(plainBytes)
+        Catch ex As Exception When Not TypeOf ex Is CryptographicException
             Throw New CryptographicException(ex.Message, ex)
         End Try
-        If encryptedBytes.Length = 0 Then Throw New CryptographicException("No cipher text.")
-        Dim plainBytes As Byte() = TripleDes.CreateDecryptor().TransformFinalBlock(encryptedBytes, 0, encryptedBytes.Length)
-        Return System.Text.Encoding.Unicode.GetString(plainBytes)
     End Function
 End Class

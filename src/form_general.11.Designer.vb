@@ -52,7 +52,6 @@ Partial Class form_general
         'KryptonButton3
         '
         Me.KryptonButton3.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.KryptonButton3.Enabled = False
         Me.KryptonButton3.Location = New System.Drawing.Point(80, 89)
         Me.KryptonButton3.Margin = New System.Windows.Forms.Padding(3, 15, 3, 3)
         Me.KryptonButton3.Name = "KryptonButton3"
@@ -73,7 +72,6 @@ Partial Class form_general
         'btnPortableShow
         '
         Me.btnPortableShow.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnPortableShow.Enabled = False
         Me.btnPortableShow.Location = New System.Drawing.Point(80, 89)
         Me.btnPortableShow.Margin = New System.Windows.Forms.Padding(3, 15, 3, 3)
         Me.btnPortableShow.Name = "btnPortableShow"
@@ -274,7 +272,7 @@ Partial Class form_general
         Me.KryptonLabel35.Name = "KryptonLabel35"
         Me.KryptonLabel35.Size = New System.Drawing.Size(318, 30)
         Me.KryptonLabel35.TabIndex = 144
-        Me.KryptonLabel35.Values.Image = Global.Gold_PassCage.My.Resources.Resources.Point_2
+        Me.KryptonLabel35.Values.Image = CType(resources.GetObject("KryptonLabel35.Values.Image"), System.Drawing.Image)
         Me.KryptonLabel35.Values.Text = "Import a export souboru hesel"
         '
         'KryptonLabel36
@@ -453,6 +451,7 @@ Partial Class form_general
         Me.KryptonButton38.Size = New System.Drawing.Size(35, 35)
         Me.KryptonButton38.TabIndex = 152
         Me.KryptonButton38.TabStop = False
+        Me.Help.SetToolTip(Me.KryptonButton38, "Nová kontrola aktivace programu")
         Me.KryptonButton38.Values.Image = CType(resources.GetObject("KryptonButton38.Values.Image"), System.Drawing.Image)
         Me.KryptonButton38.Values.Text = ""
         '
@@ -689,32 +688,12 @@ Partial Class form_general
         '
         'cmGeneral
         '
-        Me.cmGeneral.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuHeading2, Me.KryptonContextMenuItems2, Me.KryptonContextMenuItems6, Me.KryptonContextMenuHeading1, Me.KryptonContextMenuItems7})
+        Me.cmGeneral.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuHeading2, Me.KryptonContextMenuItems7})
         '
         'KryptonContextMenuHeading2
         '
         Me.KryptonContextMenuHeading2.ExtraText = ""
-        Me.KryptonContextMenuHeading2.Text = "Generátor bezpečnějších hesel"
-        '
-        'KryptonContextMenuItems2
-        '
-        Me.KryptonContextMenuItems2.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuItem1})
-        '
-        'KryptonContextMenuItem1
-        '
-        Me.KryptonContextMenuItem1.Text = "Kopírovat nové heslo do schránky"
-        '
-        'KryptonContextMenuItems6
-        '
-        Me.KryptonContextMenuItems6.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.KryptonContextMenuItem8})
-        '
-        'KryptonContextMenuItem8
-        '
-        Me.KryptonContextMenuItem8.Text = "Generovat heslo"
-        '
-        'KryptonContextMenuHeading1
-        '
-        Me.KryptonContextMenuHeading1.Text = "Předvolba"
+        Me.KryptonContextMenuHeading2.Text = "Předvolba"
         '
         'KryptonContextMenuItems7
         '

@@ -125,7 +125,7 @@ Partial Public Class form_general
         Dim PlainText As String = coded
         ' Create a new instance of the Simple3Des class
         ' passing the key value to the constructor
-        Dim DesKey As String = "<ENCRYPTION_KEY>"
+        Dim DesKey As String = "ENCRYPTION_KEY_PLACEHOLDER"
         Dim DES As New Simple3Des(DesKey)
         If coded = "?N/A" Then : Return ""
         End If
@@ -389,6 +389,7 @@ Partial Public Class form_general
 
     Sub Offline()
         btnOffline.Visible = True
+        timOffline.Enabled = True
         KryptonButton21.Enabled = False
         KryptonButton1.Enabled = False
         KryptonButton27.Enabled = False

@@ -295,6 +295,11 @@ Namespace ComponentFactory.Krypton.Toolkit
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property Panel As KryptonGroupPanel
         Public ReadOnly Property StateCommon As New PaletteState
+        ''' <summary>The panel takes the group's size at once, before the designer places its controls.</summary>
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            Panel.Size = ClientSize
+        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

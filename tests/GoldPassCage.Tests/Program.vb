@@ -2,6 +2,8 @@ Imports System.Collections.Concurrent
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs every test on one thread, where the program's default form instances live (My.Forms keeps them
 ''' per thread), and starts the program there as its own start does.
@@ -16,6 +18,8 @@ Module Program
     Sub Run(ByVal body As Action)
         If uiThread Is Nothing Then
             uiThread = New Thread(Sub()
+                                      ' The program's start takes the user from Windows authentication.
+                                      Thread.CurrentPrincipal = New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent())
                                       For Each a In work.GetConsumingEnumerable()
                                           a()
                                       Next
@@ -62,7 +66,7 @@ Module Program
     ''' <summary>A first start in an empty data folder: the master password is set and the main window opens.</summary>
     Function FirstStart(ByVal password As String) As form_general
         MyProject.Forms.form_general = Nothing
-        Dim userFolder = Path.Combine(DataFolder, System.Security.Principal.WindowsIdentity.GetCurrent().Name.Split("\"c)(0))
+        Dim userFolder = Path.Combine(DataFolder, MyProject.User.Name.Split("\"c)(0))
         If Directory.Exists(userFolder) And userFolder <> DataFolder Then Directory.Delete(userFolder, True)
         File.Delete(Path.Combine(DataFolder, "pass.dll"))
         File.Delete(Path.Combine(DataFolder, "prinote.dll"))
