@@ -39,6 +39,14 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonForm
         Inherits Form
         Public ReadOnly Property StateCommon As New PaletteState
+        ''' <summary>Keeps the form within its minimum and maximum size, as Windows does and Mono leaves out.</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If MinimumSize.Width > 0 Then width = Math.Max(width, MinimumSize.Width)
+            If MinimumSize.Height > 0 Then height = Math.Max(height, MinimumSize.Height)
+            If MaximumSize.Width > 0 Then width = Math.Min(width, MaximumSize.Width)
+            If MaximumSize.Height > 0 Then height = Math.Min(height, MaximumSize.Height)
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
     End Class
 
     Public Class KryptonButton
