@@ -499,8 +499,9 @@ Partial Public Class form_general
                         KryptonButton16_Click(Nothing, Nothing)
                     End If
                     ' Hands the text to the shell, which opens it with the default handler for its
-                    ' scheme.
-                    System.Diagnostics.Process.Start(tbUrl.Text)
+                    ' scheme. Mono's shell on Linux never hands it on, so there it goes to xdg-open
+                    ' (xdg-utils) itself.
+                    If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", tbUrl.Text) Else System.Diagnostics.Process.Start(tbUrl.Text)
                     ' Blocks until the assistance window is closed, then the entry is refreshed
                     ' below.
                     form_assistance.ShowDialog()
@@ -518,7 +519,7 @@ Partial Public Class form_general
     End Sub
 
     ' Vložení uživatelského jména do schránky
-    Private Sub KryptonButton20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles KryptonButton20.Click
+    Friend Sub KryptonButton20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles KryptonButton20.Click
         ' Copies the user name. Clipboard errors are swallowed, and then no copy notice appears.
         SecureAction()
         Try

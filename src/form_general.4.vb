@@ -241,7 +241,7 @@ Partial Public Class form_general
 
     End Sub
 
-    Private Sub KryptonButton15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton15.Click
+    Friend Sub KryptonButton15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton15.Click
         SecureAction()
         Try
             If tbPassword.Text = "" Then
