@@ -20,7 +20,11 @@ Partial Public Class form_general
         ElseIf tabNAV.SelectedPage.Name = "PAN_GENERAL" Then
 
         ElseIf tabNAV.SelectedPage.Name = "PAN_FILE" Then
+            NačteníZáloh()
             lblAktualPath.Text = ini.ReadString("DataPath", Me.User, My.Application.Info.DirectoryPath & "\" & Me.User)
+            If My.Application.Info.DirectoryPath & "\" & Me.User = lblAktualPath.Text Then rbVýchozí.Checked = True
+            If Me.btnPortable.Visible Then KryptonButton3.Visible = True
+            If RežimObnovy Then pbBackupHelp.Visible = True
         ElseIf tabNAV.SelectedPage.Name = "PAN_PRINT" Then
             GenerovatVýpis_V3()
         ElseIf tabNAV.SelectedPage.Name = "PAN_NOTE" Then
