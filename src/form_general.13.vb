@@ -4,6 +4,7 @@ Partial Public Class form_general
     ' Po přihlášení: záznamy, oblíbené, kontrola aktivace a aktualizace, hlídání nečinnosti
     Private Sub form_general_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         LoadItems()
+        lbZáznamy.Visible = True
         TopReloadImg()
         bgwAktualizace.RunWorkerAsync()
         timSecure.Enabled = True

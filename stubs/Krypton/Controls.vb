@@ -237,6 +237,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
             Set(value As KryptonContextMenu)
                 menu = value
+                ContextMenu = Nothing
                 ContextMenuStrip = If(value Is Nothing, Nothing, value.CreateStrip())
             End Set
         End Property

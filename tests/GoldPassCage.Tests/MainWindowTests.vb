@@ -39,6 +39,7 @@ Public Class MainWindowTests
                 main = MyProject.Forms.form_general
                 main.Show()
                 Application.DoEvents()
+                Assert.True(main.lbZáznamy.Visible)
                 Assert.Equal("E-maily", main.lbZáznamy.Nodes(0).Text)
                 Assert.Equal("Pošta", main.lbZáznamy.Nodes(0).Nodes(0).Text)
                 Assert.True(main.timSecure.Enabled)
