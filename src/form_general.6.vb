@@ -298,9 +298,9 @@ Partial Public Class form_general
             If NewsFont.Size < 50 Then
                 If rtbox.SelectionFont.Bold = True Then
                     ' NewsStyle is never assigned, so the new font is FontStyle.Regular. For bold
-                    ' text, KryptonButton1_Click is called afterwards.
+                    ' text, KryptonButton6_Click_1 (bold) is called afterwards to make it bold again.
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
-                    KryptonButton1_Click(Nothing, Nothing)
+                    KryptonButton6_Click_1(Nothing, Nothing)
                 Else
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
                 End If
@@ -329,7 +329,7 @@ Partial Public Class form_general
             If NewsFont.Size > 5 Then
                 If rtbox.SelectionFont.Bold = True Then
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size - 2, NewsStyle)
-                    KryptonButton1_Click(Nothing, Nothing)
+                    KryptonButton6_Click_1(Nothing, Nothing)
                 Else
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size - 2, NewsStyle)
                 End If
@@ -350,7 +350,7 @@ Partial Public Class form_general
             If NewsFont.Size < 50 Then
                 If rtbox.SelectionFont.Bold = True Then
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
-                    KryptonButton1_Click(Nothing, Nothing)
+                    KryptonButton6_Click_1(Nothing, Nothing)
                 Else
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
                 End If
@@ -445,6 +445,7 @@ Partial Public Class form_general
 
         btnEditOprava.Text = "PriNote..."
         UložitZáznamNewName()
+        btnEditOprava.Text = "Převést data"
         btnSavenote.Enabled = False
         tabNAV.SelectedPage = PAN_GENERAL
     End Sub
