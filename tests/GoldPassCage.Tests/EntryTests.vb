@@ -7,17 +7,7 @@ Public Class EntryTests
         Program.Run(
             Sub()
                 Dim main = Program.FirstStart("heslo1")
-                main.btnNew.PerformClick()
-                main.tbEditTitle.Text = "Pošta"
-                main.tbEditUrl.Text = "https://posta.example"
-                main.tbEditUsername.Text = "jan.novak"
-                main.tbEditPassword.Text = "Tajne-heslo1"
-                main.tbEditPassword2.Text = "Tajne-heslo1"
-                main.tbEditComment.Text = "osobní"
-                main.cbEditSection.Text = "E-maily"
-                Dim saved = NextMessage()
-                main.btnEditUložitZměny.PerformClick()
-                Assert.Equal("Úspěšně uloženo", saved())
+                Assert.Equal("Úspěšně uloženo", SaveNewEntry(main, "Pošta", "jan.novak", "Tajne-heslo1", "E-maily", "https://posta.example", "osobní"))
 
                 Dim category As TreeNode = main.lbZáznamy.Nodes(0)
                 Assert.Equal("E-maily", category.Text)

@@ -21,24 +21,9 @@ Public Class MainWindowTests
         Program.Run(
             Sub()
                 Dim main = Program.FirstStart("heslo1")
-                main.btnNew.PerformClick()
-                main.tbEditTitle.Text = "Pošta"
-                main.tbEditUsername.Text = "jan.novak"
-                main.tbEditPassword.Text = "Tajne-heslo1"
-                main.tbEditPassword2.Text = "Tajne-heslo1"
-                main.cbEditSection.Text = "E-maily"
-                Dim saved = NextMessage()
-                main.btnEditUložitZměny.PerformClick()
-                Assert.Equal("Úspěšně uloženo", saved())
+                Assert.Equal("Úspěšně uloženo", SaveNewEntry(main, "Pošta", "jan.novak", "Tajne-heslo1", "E-maily"))
 
-                MyProject.Forms.form_general = Nothing
-                Answer(MyProject.Forms.form_login, Sub(login)
-                                                       login.tbHesloProVstup.Text = "heslo1"
-                                                       login.KryptonButton1.PerformClick()
-                                                   End Sub)
-                main = MyProject.Forms.form_general
-                main.Show()
-                Application.DoEvents()
+                main = NextStart("heslo1")
                 Assert.True(main.lbZáznamy.Visible)
                 Assert.Equal("E-maily", main.lbZáznamy.Nodes(0).Text)
                 Assert.Equal("Pošta", main.lbZáznamy.Nodes(0).Nodes(0).Text)

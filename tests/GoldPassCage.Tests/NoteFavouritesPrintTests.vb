@@ -68,25 +68,12 @@ Public Class NoteFavouritesPrintTests
                 Assert.Same(main.PAN_GENERAL, main.tabNAV.SelectedPage)
 
                 ' The note's save leaves the next new entry to be saved with its fields.
-                main.btnNew.PerformClick()
-                main.tbEditTitle.Text = "Pošta"
-                main.tbEditUsername.Text = "jan.novak"
-                main.tbEditPassword.Text = "Tajne-heslo1"
-                main.tbEditPassword2.Text = "Tajne-heslo1"
-                main.cbEditSection.Text = "E-maily"
-                saved = NextMessage()
-                main.btnEditUložitZměny.PerformClick()
+                SaveNewEntry(main, "Pošta", "jan.novak", "Tajne-heslo1", "E-maily")
                 Assert.Equal("E-maily", main.inipass.ReadString("Pošta", "Section", ""))
 
                 ' The next start takes the note from the password file; changes left with No are dropped.
-                MyProject.Forms.form_general = Nothing
                 File.Delete(Path.Combine(DataFolder, "prinote.dll"))
-                Answer(MyProject.Forms.form_login, Sub(login)
-                                                       login.tbHesloProVstup.Text = "heslo1"
-                                                       login.KryptonButton1.PerformClick()
-                                                   End Sub)
-                main = MyProject.Forms.form_general
-                main.Show()
+                main = NextStart("heslo1")
                 main.KryptonButton17.PerformClick()
                 Assert.Equal("Kod trezoru 1234", main.rtbox.Text.TrimEnd())
                 main.rtbox.Select(0, 3)

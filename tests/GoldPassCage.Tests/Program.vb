@@ -80,4 +80,33 @@ Module Program
         Application.DoEvents()
         Return main
     End Function
+
+    ''' <summary>A later start: the master password is typed into the login and the main window opens.</summary>
+    Function NextStart(ByVal password As String) As form_general
+        MyProject.Forms.form_general = Nothing
+        Answer(MyProject.Forms.form_login, Sub(login)
+                                               login.tbHesloProVstup.Text = password
+                                               login.KryptonButton1.PerformClick()
+                                           End Sub)
+        Dim main = MyProject.Forms.form_general
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>A new entry filled in on the edit page and saved; gives back what the save says.</summary>
+    Function SaveNewEntry(ByVal main As form_general, ByVal title As String, ByVal user As String, ByVal password As String,
+                          ByVal category As String, Optional ByVal url As String = "", Optional ByVal comment As String = "") As String
+        main.btnNew.PerformClick()
+        main.tbEditTitle.Text = title
+        main.tbEditUrl.Text = url
+        main.tbEditUsername.Text = user
+        main.tbEditPassword.Text = password
+        main.tbEditPassword2.Text = password
+        main.tbEditComment.Text = comment
+        main.cbEditSection.Text = category
+        Dim saved = NextMessage()
+        main.btnEditUložitZměny.PerformClick()
+        Return saved()
+    End Function
 End Module
