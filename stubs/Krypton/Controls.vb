@@ -96,11 +96,10 @@ Namespace ComponentFactory.Krypton.Toolkit
         Implements ISupportInitialize
         Private current As KryptonCheckButton
         Public ReadOnly Property CheckButtons As New CheckButtonCollection(Me)
-        Public Event CheckedButtonChanged As EventHandler
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
-        Public Property CheckedButton As KryptonCheckButton
+        Friend Property CheckedButton As KryptonCheckButton
             Get
                 Return current
             End Get
@@ -110,7 +109,6 @@ Namespace ComponentFactory.Krypton.Toolkit
                 For Each b In CheckButtons
                     b.Checked = b Is value
                 Next
-                RaiseEvent CheckedButtonChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Friend Sub ButtonChanged(sender As Object, e As EventArgs)
@@ -349,7 +347,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Sub New()
             BackColor = SystemColors.ControlDark
         End Sub
-        Public Property Orientation As Orientation
         Public ReadOnly Property StateCommon As New PaletteState
     End Class
 
