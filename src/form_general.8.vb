@@ -7,8 +7,6 @@ Partial Public Class form_general
     Private Sub btnSavePath_Click(sender As Object, e As EventArgs) Handles btnSavePath.Click
         'doplnění výchozího umístění do pole textu
         If rbVýchozí.Checked = True Then
-            ' form_general.User goes through the default form instance. It matches Me.User only
-            ' when this form is that instance.
             tbNewPath.Text = My.Application.Info.DirectoryPath & "\" & Me.User
         End If
 
@@ -127,7 +125,8 @@ Partial Public Class form_general
 #Region "Možnosti záloh"
     Private Sub btnBackupOpen_Click(sender As Object, e As EventArgs) Handles btnBackupOpen.Click
         Try
-            Process.Start(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
+            ' Mono's shell on Linux opens no folder, so there it goes to xdg-open (xdg-utils) itself.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", (My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\").Replace("\", "/")) Else Process.Start(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
         Catch ex As Exception
             form_msgbox.lbl_caption.Text = "Chyba"
             form_msgbox.lbl_msgbox.Text = "Složku záloh souboru hesel se nepodařilo otevřít"
@@ -272,17 +271,15 @@ Partial Public Class form_general
                 If form_msg_quest.ShowDialog = Windows.Forms.DialogResult.Yes Then
                     Try
                         Try
-                            ' This removes the previous import backup so the rename below has a
-                            ' free name. If the file is missing, the error is ignored.
-                            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & Me.User & "\backup-passfile.gpc")
+                            ' This removes the previous import backup beside CestaKHeslům so the
+                            ' rename below has a free name. If the file is missing, the error is ignored.
+                            My.Computer.FileSystem.DeleteFile(CestaKHeslům.Replace("\passfile.gpc", "\backup-passfile.gpc"))
                         Catch ex As Exception
                         End Try
 
                         Try
                             ' RenameFile keeps the file in its own folder, so the old file ends up
-                            ' beside CestaKHeslům. The delete above targets the default user
-                            ' folder, so both refer to the same file only when the data lives
-                            ' there.
+                            ' beside CestaKHeslům.
                             My.Computer.FileSystem.RenameFile(CestaKHeslům, "backup-passfile.gpc")
                         Catch ex As Exception
                         End Try

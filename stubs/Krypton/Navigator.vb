@@ -89,11 +89,13 @@ Namespace ComponentFactory.Krypton.Navigator
             End Get
             Set(value As KryptonPage)
                 If value Is selected Then Return
+                ' The page that was shown is still visible while the change is raised.
                 selected = value
-                For Each page In Pages
-                    page.Visible = page Is value
-                Next
+                If value IsNot Nothing Then value.Visible = True
                 RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
+                For Each page In Pages
+                    page.Visible = page Is selected
+                Next
             End Set
         End Property
         Public Property SelectedIndex As Integer

@@ -1,0 +1,168 @@
+Imports Ionic.Zip
+
+Public Class FileOptionsTests
+
+    ''' <summary>Closes the next message boxes one after another and keeps their texts.</summary>
+    Private Function Messages(ByVal count As Integer) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim answerNext As Action = Nothing
+        answerNext = Sub() Answer(MyProject.Forms.form_msgbox, Sub(box)
+                                                                   texts.Add(box.lbl_msgbox.Text)
+                                                                   If texts.Count < count Then answerNext()
+                                                                   box.KryptonButton1.PerformClick()
+                                                               End Sub)
+        answerNext()
+        Return texts
+    End Function
+
+    Private Sub AnswerYes()
+        Answer(MyProject.Forms.form_msg_quest, Sub(quest) quest.KryptonButton1.PerformClick())
+    End Sub
+
+    ''' <summary>The next start of the program, with the login answered.</summary>
+    Private Function NextStart(ByVal password As String) As form_general
+        MyProject.Forms.form_general = Nothing
+        Answer(MyProject.Forms.form_login, Sub(login)
+                                               login.tbHesloProVstup.Text = password
+                                               login.KryptonButton1.PerformClick()
+                                           End Sub)
+        Dim main = MyProject.Forms.form_general
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ' Application.Restart, which ends restore, import and the change of location, cannot start the test
+    ' runner again (it has no entry assembly) and throws NotSupportedException; the next start is NextStart.
+
+    <Fact>
+    Sub ABackupIsRestoredOverThePasswordFileAndThenDeleted()
+        Program.Run(
+            Sub()
+                Dim main = Program.FirstStart("heslo1")
+                main.Backup(0)
+                main.btnNew.PerformClick()
+                main.tbEditTitle.Text = "Pošta"
+                main.tbEditUsername.Text = "jan.novak"
+                main.tbEditPassword.Text = "Tajne-heslo1"
+                main.tbEditPassword2.Text = "Tajne-heslo1"
+                main.cbEditSection.Text = "E-maily"
+                NextMessage()
+                main.btnEditUložitZměny.PerformClick()
+
+                main.KryptonButton19.PerformClick()
+                Dim none = NextMessage()
+                main.btnBackupRecovery.PerformClick()
+                Assert.Equal("Nebyla vybrána záloha k obnově.", none())
+                main.lbListZáloh.SelectedIndex = 0
+                Dim backup = DataFolder & "\" & main.User & "\Backup\" & main.lbListZáloh.Text
+                AnswerYes()
+                Dim restored = Messages(2)
+                main.btnBackupRecovery.PerformClick()
+                Assert.Equal("Operace byla úspěšně dokončena. Program bude restartován.", restored(0))
+                Assert.Equal(File.ReadAllBytes(backup), File.ReadAllBytes(main.CestaKHeslům))
+
+                main = NextStart("heslo1")
+                Assert.Empty(main.tbTitle.Items)
+                main.KryptonButton19.PerformClick()
+                main.lbListZáloh.SelectedIndex = 0
+                AnswerYes()
+                Dim deleted = NextMessage()
+                main.btnBackupDelete.PerformClick()
+                Assert.Equal("Záloha souboru hesel smazána", deleted())
+                Assert.Empty(main.lbListZáloh.Items)
+                Assert.False(File.Exists(backup))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub ThePasswordFileMovesToTheChosenFolderAndOpensThereNextTime()
+        Program.Run(
+            Sub()
+                Dim main = Program.FirstStart("heslo1")
+                Dim folder = Path.Combine(Path.GetTempPath(), "gpc-" & Guid.NewGuid().ToString("N"))
+                main.KryptonButton19.PerformClick()
+                Dim same = NextMessage()
+                main.btnSavePath.PerformClick()
+                Assert.Equal("Aktuálně používané umístění je shodné s novým. Zadejte prosím jiné.", same())
+
+                main.rbVlastní.Checked = True
+                ' What btnOpenPath's folder dialog writes.
+                main.tbNewPath.Text = folder
+                Dim missing = NextMessage()
+                main.btnSavePath.PerformClick()
+                Assert.Equal("Zadaná složka neexistuje.", missing())
+
+                Directory.CreateDirectory(folder)
+                Dim saved = NextMessage()
+                Assert.Throws(Of NotSupportedException)(Sub() main.btnSavePath.PerformClick())
+                Assert.Equal("Změna umístění uložena. Program musí být restartován.", saved())
+
+                main = NextStart("heslo1")
+                Assert.Equal(folder & "\passfile.gpc", main.CestaKHeslům)
+                Assert.Equal("heslo1", main.GeneralPass)
+                Assert.False(File.Exists(DataFolder & "\" & main.User & "\passfile.gpc"))
+                Directory.Delete(folder, True)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheExitButtonBacksUpThePasswordFile()
+        Program.Run(
+            Sub()
+                Dim main = Program.FirstStart("heslo1")
+                main.KryptonButton13.PerformClick()
+                Assert.True(main.IsDisposed)
+                Dim newest = Directory.GetFiles(DataFolder & "\" & main.User & "\Backup").Max()
+                Assert.Equal(File.ReadAllBytes(main.CestaKHeslům), File.ReadAllBytes(newest))
+                Assert.False(File.Exists(Path.Combine(DataFolder, "pass.dll")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub PlainDataOfAnOlderVersionIsConvertedAndDecodes()
+        Program.Run(
+            Sub()
+                Dim main = Program.FirstStart("heslo1")
+                Dim oldData = String.Join(vbCrLf, {"[Pošta]", "Url=https://posta.example", "Username=jan.novak",
+                                                   "Password=Tajne-heslo1", "Comment=osobní", "Section=E-maily",
+                                                   "[GPC_DATA]", "ver=3510"})
+                Using zip = ZipFile.Read(main.CestaKHeslům)
+                    zip.Password = "heslo1"
+                    zip.Encryption = EncryptionAlgorithm.WinZipAes256
+                    zip.UpdateEntry("pass.dll", System.Text.Encoding.UTF8.GetBytes(oldData))
+                    zip.Save()
+                End Using
+
+                Dim asked As String = Nothing
+                Answer(MyProject.Forms.form_msg_quest, Sub(quest)
+                                                           asked = quest.lbl_msgboxQ.Text
+                                                           quest.KryptonButton1.PerformClick()
+                                                       End Sub)
+                main = NextStart("heslo1")
+                Assert.Equal("Chcete nyní převést potřebné údaje?", asked)
+                Assert.Same(main.PAN_EDIT, main.tabNAV.SelectedPage)
+                Dim done = NextMessage()
+                main.btnEditOprava.PerformClick()
+                Assert.Equal("Operace dokončena", done())
+                Assert.False(main.btnPřevést.Visible)
+
+                Using zip = ZipFile.Read(main.CestaKHeslům), stored As New MemoryStream()
+                    zip.Password = "heslo1"
+                    zip("pass.dll").Extract(stored)
+                    Dim content = System.Text.Encoding.UTF8.GetString(stored.ToArray())
+                    Assert.Contains("ver=4000", content)
+                    Assert.DoesNotContain("jan.novak", content)
+                    Assert.DoesNotContain("Tajne-heslo1", content)
+                End Using
+                main = NextStart("heslo1")
+                main.lbZáznamy.SelectedNode = main.lbZáznamy.Nodes(0).Nodes(0)
+                Assert.Equal("jan.novak", main.tbUsername.Text)
+                Assert.Equal("https://posta.example", main.tbUrl.Text)
+                Assert.Equal("osobní", main.tbComment.Text)
+                main.KryptonButton16.PerformClick()
+                Assert.Equal("Tajne-heslo1", main.tbPassword.Text)
+            End Sub)
+    End Sub
+
+End Class
