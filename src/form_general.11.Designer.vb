@@ -738,6 +738,7 @@ Partial Class form_general
         '
         'timClip
         '
+        Me.timClip.Enabled = True
         Me.timClip.Interval = 1000
     End Sub
 
