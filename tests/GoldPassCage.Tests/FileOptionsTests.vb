@@ -19,19 +19,6 @@ Public Class FileOptionsTests
         Answer(MyProject.Forms.form_msg_quest, Sub(quest) quest.KryptonButton1.PerformClick())
     End Sub
 
-    ''' <summary>The next start of the program, with the login answered.</summary>
-    Private Function NextStart(ByVal password As String) As form_general
-        MyProject.Forms.form_general = Nothing
-        Answer(MyProject.Forms.form_login, Sub(login)
-                                               login.tbHesloProVstup.Text = password
-                                               login.KryptonButton1.PerformClick()
-                                           End Sub)
-        Dim main = MyProject.Forms.form_general
-        main.Show()
-        Application.DoEvents()
-        Return main
-    End Function
-
     ' Application.Restart, which ends restore, import and the change of location, cannot start the test
     ' runner again (it has no entry assembly) and throws NotSupportedException; the next start is NextStart.
 
@@ -41,14 +28,7 @@ Public Class FileOptionsTests
             Sub()
                 Dim main = Program.FirstStart("heslo1")
                 main.Backup(0)
-                main.btnNew.PerformClick()
-                main.tbEditTitle.Text = "Pošta"
-                main.tbEditUsername.Text = "jan.novak"
-                main.tbEditPassword.Text = "Tajne-heslo1"
-                main.tbEditPassword2.Text = "Tajne-heslo1"
-                main.cbEditSection.Text = "E-maily"
-                NextMessage()
-                main.btnEditUložitZměny.PerformClick()
+                SaveNewEntry(main, "Pošta", "jan.novak", "Tajne-heslo1", "E-maily")
 
                 main.KryptonButton19.PerformClick()
                 Dim none = NextMessage()
