@@ -499,9 +499,8 @@ Partial Public Class form_general
                         KryptonButton16_Click(Nothing, Nothing)
                     End If
                     ' Hands the text to the shell, which opens it with the default handler for its
-                    ' scheme. Mono's shell on Linux never hands it on, so there it goes to xdg-open
-                    ' (xdg-utils) itself.
-                    If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", tbUrl.Text) Else System.Diagnostics.Process.Start(tbUrl.Text)
+                    ' scheme.
+                    ShellOpen(tbUrl.Text)
                     ' Blocks until the assistance window is closed, then the entry is refreshed
                     ' below.
                     form_assistance.ShowDialog()

@@ -15,6 +15,12 @@ Partial Public Class form_general
         If Me.WindowState = FormWindowState.Normal And Me.Location.X <> 0 Then WinLocation = Me.Location
     End Sub
 
+    ' Adresu, soubor nebo složku otevře program, který k nim systém určil; shell Mona na Linuxu
+    ' nic nepředá, proto tam jde cesta (s "/" místo "\") přímo xdg-open (xdg-utils)
+    Sub ShellOpen(ByVal target As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", Chr(34) & target.Replace("\", "/") & Chr(34)) Else Process.Start(target)
+    End Sub
+
     Private Sub KryptonButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub

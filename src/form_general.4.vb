@@ -165,7 +165,7 @@ Partial Public Class form_general
                 btnInfo.Visible = False 'nezobrazovat zpravu vickrat
                 Dim infoUri As Uri = Nothing
                 If Uri.TryCreate(dwn.ReadString("INFO", "url", ""), UriKind.Absolute, infoUri) AndAlso (infoUri.Scheme = Uri.UriSchemeHttp OrElse infoUri.Scheme = Uri.UriSchemeHttps) Then
-                    System.Diagnostics.Process.Start(infoUri.AbsoluteUri)
+                    ShellOpen(infoUri.AbsoluteUri)
                 End If
             Catch ex As Exception
             End Try
@@ -308,7 +308,7 @@ Partial Public Class form_general
 
     Private Sub btnBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackup.Click
         Backup(500)
-        If btnAktualizovat.Visible = True Then : System.Diagnostics.Process.Start(UpdateWebPage) : End If
+        If btnAktualizovat.Visible = True Then : ShellOpen(UpdateWebPage) : End If
     End Sub
 
     Sub RefreshSize()
@@ -403,7 +403,7 @@ Partial Public Class form_general
 
     Private Sub btnAktualizovat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAktualizovat.Click
 
-        If My.Computer.Keyboard.ShiftKeyDown Then : form_msgbox.lbl_caption.Text = "Jednorázově zpřístupněno" : form_msgbox.lbl_msgbox.Text = "Deaktivace aktualizace" : form_msgbox.ShowDialog() : btnAktualizovat.Visible = False : Else : btnAktualizovat.Visible = False : System.Diagnostics.Process.Start(UpdateWebPage) : End If
+        If My.Computer.Keyboard.ShiftKeyDown Then : form_msgbox.lbl_caption.Text = "Jednorázově zpřístupněno" : form_msgbox.lbl_msgbox.Text = "Deaktivace aktualizace" : form_msgbox.ShowDialog() : btnAktualizovat.Visible = False : Else : btnAktualizovat.Visible = False : ShellOpen(UpdateWebPage) : End If
     End Sub
 
     Private Sub KryptonButton27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton27.Click
@@ -437,7 +437,7 @@ Partial Public Class form_general
             btnOffline.Visible = False
             Online()
         Else
-            System.Diagnostics.Process.Start("http://passcage.example")
+            ShellOpen("http://passcage.example")
         End If
     End Sub
 

@@ -78,7 +78,7 @@ Partial Public Class form_general
         Dim iniDwn As workIni.IniReader = New IniReader(My.Application.Info.DirectoryPath & "\dwn.ini")
 
         Try
-            Process.Start(iniDwn.ReadString("INFO", "url", ""))
+            ShellOpen(iniDwn.ReadString("INFO", "url", ""))
             ' With auto = 99 and btnAktualizovat hidden, the stored version is written one below
             ' the downloaded one. Otherwise the two are made equal. For example, a downloaded ver
             ' of 12 is stored as 11 or 12.
@@ -115,7 +115,7 @@ Partial Public Class form_general
 
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\pass.dll", My.Computer.FileSystem.SpecialDirectories.Desktop & "\data.ini")
             File.SetAttributes(My.Computer.FileSystem.SpecialDirectories.Desktop & "\data.ini", FileAttributes.Normal)
-            Process.Start(My.Computer.FileSystem.SpecialDirectories.Desktop & "\data.ini")
+            ShellOpen(My.Computer.FileSystem.SpecialDirectories.Desktop & "\data.ini")
             Exit Sub
         End If
 
@@ -275,7 +275,7 @@ Partial Public Class form_general
 
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("http://passvendor.example")
+        ShellOpen("http://passvendor.example")
     End Sub
 
     Private Sub KryptonColorButton1_SelectedColorChanged(sender As Object, e As ColorEventArgs)

@@ -125,8 +125,7 @@ Partial Public Class form_general
 #Region "Možnosti záloh"
     Private Sub btnBackupOpen_Click(sender As Object, e As EventArgs) Handles btnBackupOpen.Click
         Try
-            ' Mono's shell on Linux opens no folder, so there it goes to xdg-open (xdg-utils) itself.
-            If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", (My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\").Replace("\", "/")) Else Process.Start(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
+            ShellOpen(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
         Catch ex As Exception
             form_msgbox.lbl_caption.Text = "Chyba"
             form_msgbox.lbl_msgbox.Text = "Složku záloh souboru hesel se nepodařilo otevřít"
@@ -389,9 +388,8 @@ Partial Public Class form_general
                 End If
 
                 btnInfo.Visible = False
-                ' If dwn.ini has no url, Process.Start gets an empty string and throws. The empty
-                ' Catch swallows that, so closing carries on.
-                Process.Start(verifyIni.ReadString("INFO", "url", ""))
+                ' If the page cannot be handed on, the empty Catch swallows that, so closing carries on.
+                ShellOpen(verifyIni.ReadString("INFO", "url", ""))
             Catch ex As Exception
 
             End Try

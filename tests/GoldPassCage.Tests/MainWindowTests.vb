@@ -42,6 +42,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub TheOfflineButtonHandsItsAddressOnAndTheProgramGoesOn()
+        Program.Run(
+            Sub()
+                Dim main = Program.FirstStart("heslo1")
+                WaitForActivationCheck(main)
+                ' xdg-open hands the address to $BROWSER; this one only makes a folder named by it.
+                Dim opened = Path.Combine(Path.GetTempPath(), "gpc-browser" & Now.Ticks)
+                Environment.SetEnvironmentVariable("BROWSER", "mkdir -p " & opened & "/%s")
+                main.btnOffline.PerformClick()
+                Environment.SetEnvironmentVariable("BROWSER", Nothing)
+                Assert.True(Threading.SpinWait.SpinUntil(Function() Directory.Exists(Path.Combine(opened, "http:", "passcage.example")), 5000))
+                Assert.True(main.Visible)
+                Directory.Delete(opened, True)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub TheLockCountsDownAndTheMasterPasswordUnlocks()
         Program.Run(
             Sub()
