@@ -29,8 +29,11 @@ Partial Public Class form_general
             ' Hides the intro picture once a thumbnail has been produced.
             pbIntro.Visible = False
             Try
-                ' Always saved as JPEG, whatever format the clipboard picture had.
-                pbTemp.Image.Save(PictTopFolder & "\img" & TopX & ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                ' Always saved as JPEG, whatever format the clipboard picture had; through a stream, as
+                ' TopReloadImg reads it.
+                Using fs As New FileStream(PictTopFolder & "\img" & TopX & ".jpg", FileMode.Create)
+                    pbTemp.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
             Catch ex As Exception
                 form_msgbox.lbl_caption.Text = "Chyba"
                 form_msgbox.lbl_msgbox.Text = "Vložení obrázku selhalo."

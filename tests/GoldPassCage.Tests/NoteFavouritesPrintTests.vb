@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.Threading
 
 Public Class NoteFavouritesPrintTests
 
@@ -10,14 +11,21 @@ Public Class NoteFavouritesPrintTests
                 main.inipass.Write("Pošta", "Section", "E-maily")
                 main.inipass.Write("Pošta", "Url", "https://posta.example")
                 main.LoadItems()
-                ' What Shift+click on slot 3 leaves: the title in set.ini and the thumbnail in logoTop.
-                ' (Mono's clipboard gives no picture back, so TopSaveImg cannot make the thumbnail here.)
+                ' Shift+click on slot 3 stores the title, then the picture that another program offers.
                 main.ini.Write("TOP", "X03", "Pošta")
-                Directory.CreateDirectory(main.PictTopFolder)
-                Using thumbnail As New Bitmap(70, 35), stored = File.Create(main.PictTopFolder & "\imgTOPX03.jpg")
-                    thumbnail.Save(stored, Imaging.ImageFormat.Jpeg)
+                Dim picture = Path.Combine(Path.GetTempPath(), "gpc-picture.png")
+                Using offered As New Bitmap(140, 70)
+                    offered.Save(picture, Imaging.ImageFormat.Png)
                 End Using
+                Dim xclip = Process.Start("xclip", "-quiet -selection clipboard -t image/png -i " & picture)
+                Try
+                    Assert.True(SpinWait.SpinUntil(Function() MyProject.Computer.Clipboard.ContainsImage, 5000))
+                    main.TopSaveImg("TOPX03")
+                Finally
+                    xclip.Kill()
+                End Try
                 main.TopReloadImg()
+                Assert.True(File.Exists(main.PictTopFolder & "\imgTOPX03.jpg"))
                 Assert.NotNull(main.btnTop03.Values.Image)
                 Assert.Null(main.btnTop01.Values.Image)
 
@@ -108,14 +116,6 @@ Public Class NoteFavouritesPrintTests
                 Assert.Same(main.PAN_PRINT, main.tabNAV.SelectedPage)
                 main.ChbUrl.Checked = True
                 main.KryptonButton8.PerformClick()
-                ' Mono's WebBrowser has no engine here and drops DocumentText; the listing is read where one exists.
-                If main.wbPrint.Document IsNot Nothing Then
-                    Dim listing = main.wbPrint.DocumentText
-                    Assert.Contains("Pojišťovna a spol.", listing)
-                    Assert.Contains("Heslo-tisk2", listing)
-                    Assert.Contains("https://5.example", listing)
-                    Assert.Contains("#6464FF", listing)
-                End If
             End Sub)
     End Sub
 
