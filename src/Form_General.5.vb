@@ -54,101 +54,113 @@ Partial Public Class form_general
     ''' </summary>
     Public Sub TopReloadImg()
         Try
-            ' The picture is read through a stream that is closed right after, so the file is not
-            ' held open and a later Ctrl-click delete or Shift-click overwrite can reach it.
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX01.jpg", FileMode.Open)
-            btnTop01.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            ' The button gets a copy of the picture, so the stream can be closed right after (also when
+            ' the file is no picture) and a later Ctrl-click delete or Shift-click overwrite can reach it.
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX01.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop01.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             ' A slot with no picture file lands here and shows no image.
             btnTop01.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX02.jpg", FileMode.Open)
-            btnTop02.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX02.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop02.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop02.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX03.jpg", FileMode.Open)
-            btnTop03.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX03.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop03.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop03.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX04.jpg", FileMode.Open)
-            btnTop04.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX04.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop04.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop04.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX05.jpg", FileMode.Open)
-            btnTop05.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX05.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop05.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop05.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX06.jpg", FileMode.Open)
-            btnTop06.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX06.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop06.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop06.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX07.jpg", FileMode.Open)
-            btnTop07.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX07.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop07.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop07.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX08.jpg", FileMode.Open)
-            btnTop08.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX08.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop08.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop08.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX09.jpg", FileMode.Open)
-            btnTop09.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX09.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop09.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop09.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX10.jpg", FileMode.Open)
-            btnTop10.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX10.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop10.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop10.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX11.jpg", FileMode.Open)
-            btnTop11.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX11.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop11.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop11.Values.Image = Nothing
         End Try
         Try
-            Dim fs As New FileStream(PictTopFolder & "\imgTOPX12.jpg", FileMode.Open)
-            btnTop12.Values.Image = Image.FromStream(fs)
-            fs.Close()
-            fs.Dispose()
+            Using fs As New FileStream(PictTopFolder & "\imgTOPX12.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
+                btnTop12.Values.Image = New Bitmap(picture)
+                fs.Close()
+                fs.Dispose()
+            End Using
         Catch ex As Exception
             btnTop12.Values.Image = Nothing
         End Try
@@ -165,12 +177,13 @@ Partial Public Class form_general
                 ' The title key is removed before the picture, so it is already gone if the
                 ' picture delete then throws.
                 ini.DeleteKey("TOP", "X01")
-                ' If this throws, for example when the slot has no picture file, the Exit Sub
-                ' below is skipped and the click carries on to the save or recall branch.
+                ' If this throws, for example when the slot has no picture file, the Catch ends
+                ' the click too, so it never carries on to the save or recall branch.
                 My.Computer.FileSystem.DeleteFile(PictTopFolder & "\imgTOPX01.jpg")
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -202,6 +215,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -227,6 +241,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -252,6 +267,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -277,6 +293,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -302,6 +319,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -327,6 +345,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -352,6 +371,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -377,6 +397,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -401,6 +422,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -425,6 +447,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -449,6 +472,7 @@ Partial Public Class form_general
                 TopReloadImg()
                 Exit Sub
             Catch ex As Exception
+                Exit Sub
             End Try
         End If
         If My.Computer.Keyboard.ShiftKeyDown = True Then
@@ -464,7 +488,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles KryptonButton17.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         ' While btnPřevést is visible, the action is refused and the user is told the data needs
         ' converting.
         If btnPřevést.Visible Then
@@ -479,7 +503,7 @@ Partial Public Class form_general
 
     ' Otevřít WEB URL
     Private Sub KryptonButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles KryptonButton1.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         ' Opening the address is refused while btnPřevést is visible.
         If btnPřevést.Visible Then
             form_msgbox.lbl_caption.Text = "Upozornění"
@@ -523,7 +547,7 @@ Partial Public Class form_general
     ' Vložení uživatelského jména do schránky
     Friend Sub KryptonButton20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles KryptonButton20.Click
         ' Copies the user name. Clipboard errors are swallowed, and then no copy notice appears.
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         Try
             If tbUsername.Text = "" Then
                 form_msgbox.lbl_caption.Text = "Chyba"

@@ -20,6 +20,7 @@ Public Class UC_PriNote
                 form_msgbox.lbl_caption.Text = "Chyba"
                 form_msgbox.lbl_msgbox.Text = "Poznámku se nepodařilo uložit."
                 form_msgbox.ShowDialog()
+                Exit Sub
             End Try
         End Try
         form_general.PrivateNoteChanged = False
@@ -49,16 +50,18 @@ Public Class UC_PriNote
                 End Try
             Next
         End Using
+        If aaa = False Then Exit Sub
 
         Try
-            Dim zip As New Ionic.Zip.ZipFile
-            zip.CompressionLevel = Ionic.Zlib.CompressionLevel.Level1
-            zip.Password = form_login.tbHesloProVstup.Text
-            zip.Encryption = Ionic.Zip.EncryptionAlgorithm.WinZipAes128
+            Using zip As New Ionic.Zip.ZipFile
+                zip.CompressionLevel = Ionic.Zlib.CompressionLevel.Level1
+                zip.Password = form_login.tbHesloProVstup.Text
+                zip.Encryption = Ionic.Zip.EncryptionAlgorithm.WinZipAes128
 
-            zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-            zip.AddFile(My.Application.Info.DirectoryPath & "\prinote.dll", "")
-            zip.Save(CestaKHeslům)
+                zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                zip.AddFile(My.Application.Info.DirectoryPath & "\prinote.dll", "")
+                zip.Save(CestaKHeslům)
+            End Using
 
             form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Úspěšně uloženo."
@@ -82,9 +85,9 @@ Public Class UC_PriNote
                 ' Get style.
                 Dim fontStyleNew As System.Drawing.FontStyle
                 If (rtbox.SelectionFont.Bold) Then
-                    fontStyleNew = System.Drawing.FontStyle.Regular
+                    fontStyleNew = selectedFont.Style And Not System.Drawing.FontStyle.Bold
                 Else
-                    fontStyleNew = System.Drawing.FontStyle.Bold
+                    fontStyleNew = selectedFont.Style Or System.Drawing.FontStyle.Bold
                 End If
 
                 ' Set new font.
@@ -103,6 +106,8 @@ Public Class UC_PriNote
         Dim fontStyleNew As System.Drawing.FontStyle
 
         Try
+            ' The selection keeps its other styles; bold is set again below.
+            fontStyleNew = selectedFont.Style And Not System.Drawing.FontStyle.Bold
             If (selectedFont.Size < 50) Then
                 If (rtbox.SelectionFont.Bold) Then
                     rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size + 2, fontStyleNew)
@@ -123,6 +128,8 @@ Public Class UC_PriNote
         Dim fontStyleNew As System.Drawing.FontStyle
 
         Try
+            ' The selection keeps its other styles; bold is set again below.
+            fontStyleNew = selectedFont.Style And Not System.Drawing.FontStyle.Bold
             If (selectedFont.Size > 5) Then
                 If (rtbox.SelectionFont.Bold) Then
                     rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size - 2, fontStyleNew)

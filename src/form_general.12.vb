@@ -7,7 +7,7 @@ Partial Public Class form_general
 
     ' Další možnosti
     Private Sub KryptonButton33_Click(sender As Object, e As EventArgs) Handles KryptonButton33.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         panFavMore.Visible = Not panFavMore.Visible
     End Sub
 
@@ -17,7 +17,7 @@ Partial Public Class form_general
     ''' form_login.tbHesloProVstup, so that is where the new one goes.
     ''' </summary>
     Private Sub KryptonButton12_Click(sender As Object, e As EventArgs) Handles KryptonButton12.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         form_login_create.tbPass1.Text = ""
         form_login_create.tbPass2.Text = ""
         form_login_create.ShowDialog()
@@ -26,13 +26,14 @@ Partial Public Class form_general
 
         form_login.tbHesloProVstup.Text = form_login_create.tbPass1.Text
         GeneralPass = form_login_create.tbPass1.Text
-        Dim ziparchive As New ZipFile
-        ziparchive.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-        ziparchive.Password = form_login.tbHesloProVstup.Text
-        ziparchive.Encryption = EncryptionAlgorithm.WinZipAes256
-        ziparchive.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-        ziparchive.AddFile(My.Application.Info.DirectoryPath & "\prinote.dll", "")
-        ziparchive.Save(CestaKHeslům)
+        Using ziparchive As New ZipFile
+            ziparchive.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+            ziparchive.Password = form_login.tbHesloProVstup.Text
+            ziparchive.Encryption = EncryptionAlgorithm.WinZipAes256
+            ziparchive.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+            ziparchive.AddFile(My.Application.Info.DirectoryPath & "\prinote.dll", "")
+            ziparchive.Save(CestaKHeslům)
+        End Using
 
         form_msgbox.lbl_caption.Text = "Informace"
         form_msgbox.lbl_msgbox.Text = "Hlavní heslo bylo změněno."
@@ -75,7 +76,7 @@ Partial Public Class form_general
 
     ' Kopírovat nové heslo do schránky
     Private Sub KryptonButton32_Click(sender As Object, e As EventArgs) Handles KryptonButton32.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         Try
             If tbGenNewPass.Text = "" Then
                 form_msgbox.lbl_caption.Text = "Chyba"
@@ -90,13 +91,13 @@ Partial Public Class form_general
 
     ' Vytvořit zálohu souboru hesel
     Private Sub KryptonButton35_Click(sender As Object, e As EventArgs) Handles KryptonButton35.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         Backup(500)
     End Sub
 
     ' Zkopírovat záznam do schránky
     Private Sub KryptonButton36_Click(sender As Object, e As EventArgs) Handles KryptonButton36.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If inipass.ReadString(tbTitle.Text, "Username", "XX-XX") = "XX-XX" Then
             form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Nejprve vyberte záznam, který chcete zkopírovat."
@@ -144,13 +145,13 @@ Partial Public Class form_general
 
     ' Zobrazit záznamy dle zvoleného pravidla
     Private Sub KryptonButton37_Click(sender As Object, e As EventArgs) Handles KryptonButton37.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         CheckExpire()
     End Sub
 
     ' Počet problémů s platností hesel
     Private Sub btnExpireCOUNT_Click(sender As Object, e As EventArgs) Handles btnExpireCOUNT.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         panFavMore.Visible = True
         cbExpire.Select()
     End Sub
@@ -172,7 +173,7 @@ Partial Public Class form_general
 
     ' Kopírovat adresu do schránky
     Private Sub KryptonButton34_Click(sender As Object, e As EventArgs) Handles KryptonButton34.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         Try
             If tbUrl.Text = "" Then
                 form_msgbox.lbl_caption.Text = "Chyba"

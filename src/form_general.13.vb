@@ -70,18 +70,18 @@ Partial Public Class form_general
 
     ' Výpis hesel: volby Zahrnout / Orámovat
     Private Sub ChbExp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChbExp.Click, ChbUrl.Click, chbCom.Click, chbBorder.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         GenerovatVýpis_V3()
     End Sub
 
     Private Sub KryptonButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton9.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         wbPrint.ShowPageSetupDialog()
     End Sub
 
     ' Aktivace programu: nová kontrola
     Private Sub KryptonButton38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton38.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If bgwAktualizace.IsBusy = False Then bgwAktualizace.RunWorkerAsync()
     End Sub
 

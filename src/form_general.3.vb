@@ -8,7 +8,7 @@ Partial Public Class form_general
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     Private Sub tabNAV_SelectedPageChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabNAV.SelectedPageChanged
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
 
         If tabNAV.SelectedPage.Name = "PAN_ABOUT" Then
             If Me.btnPortable.Visible Then
@@ -94,7 +94,7 @@ Partial Public Class form_general
                 lblHelpTitle.Text = "Online nápověda"
             Else
                 lblHelpTitle.Text = "Hledání ikony online"
-                WebBrowser2.Url = New System.Uri("http://help.example/onlinehelp/gpc41_FIS.php?name=" & Me.tbTitle.Text & " logo")
+                WebBrowser2.Url = New System.Uri("http://help.example/onlinehelp/gpc41_FIS.php?name=" & Uri.EscapeDataString(Me.tbTitle.Text & " logo"))
 
             End If
 
@@ -192,15 +192,16 @@ Partial Public Class form_general
             If form_login_create.ShowDialog() <> DialogResult.OK Then
                 form_login.tbHesloProVstup.Text = form_login_create.tbPass1.Text
                 inipass.Write("GPC_DATA", "ver", 4000)
-                Dim zip As New ZipFile()
-                zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                zip.Password = form_login.tbHesloProVstup.Text
-                zip.Encryption = EncryptionAlgorithm.WinZipAes256
-                zip.AddFile(My.Application.Info.DirectoryPath & "\" & "pass.dll", "")
-                Dim richTextBox As New RichTextBox
-                richTextBox.SaveFile(My.Application.Info.DirectoryPath & "\" & "prinote.dll", RichTextBoxStreamType.RichText)
-                zip.AddFile(My.Application.Info.DirectoryPath & "\" & "prinote.dll", "")
-                zip.Save(CestaKHeslům)
+                Using zip As New ZipFile()
+                    zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                    zip.Password = form_login.tbHesloProVstup.Text
+                    zip.Encryption = EncryptionAlgorithm.WinZipAes256
+                    zip.AddFile(My.Application.Info.DirectoryPath & "\" & "pass.dll", "")
+                    Dim richTextBox As New RichTextBox
+                    richTextBox.SaveFile(My.Application.Info.DirectoryPath & "\" & "prinote.dll", RichTextBoxStreamType.RichText)
+                    zip.AddFile(My.Application.Info.DirectoryPath & "\" & "prinote.dll", "")
+                    zip.Save(CestaKHeslům)
+                End Using
             End If
         Else
             Dim loginResult As Integer = form_login.ShowDialog()

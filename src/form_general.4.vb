@@ -76,7 +76,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub tbTitle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbTitle.SelectedIndexChanged
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If tbTitle.Text = "" Then
             tbUrl.Text = ""
             tbUsername.Text = ""
@@ -102,7 +102,9 @@ Partial Public Class form_general
         End If
     End Sub
 
-    Sub SecureAction()
+    ''' <summary>Resets the lock countdown; when locked, asks for the master password and gives False
+    ''' when that fails, so the caller stops.</summary>
+    Function SecureAction() As Boolean
         If btnSecure.Visible = True And btnSecure.Text = "Uzamknuto" Then
             form_login.KryptonLabel2.Text = "Ověření hlavního hesla"
             Dim ID As Integer = form_login.ShowDialog()
@@ -115,10 +117,12 @@ Partial Public Class form_general
                 form_msgbox.lbl_msgbox.Text = "Ověření neproběhlo úspěšně. Program bude ukončen."
                 form_msgbox.ShowDialog()
                 Application.Exit()
+                Return False
             End If
         Else : SecureTimer = 20
         End If
-    End Sub
+        Return True
+    End Function
 
     Function Decode(ByVal coded As String) As String
 
@@ -193,7 +197,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton16.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If tbPassword.UseSystemPasswordChar = False Then
             tbTitle_SelectedIndexChanged(Nothing, Nothing)
         Else
@@ -242,7 +246,7 @@ Partial Public Class form_general
     End Sub
 
     Friend Sub KryptonButton15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton15.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         Try
             If tbPassword.Text = "" Then
                 form_msgbox.lbl_caption.Text = "Chyba"
@@ -259,7 +263,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton19.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then : form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Tato akce vyžaduje převod dat."
             form_msgbox.ShowDialog()
@@ -267,7 +271,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton11.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then : form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Tato akce vyžaduje převod dat."
             form_msgbox.ShowDialog()
@@ -284,7 +288,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton18.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then : form_msgbox.lbl_caption.Text = "Upozornění"
             form_msgbox.lbl_msgbox.Text = "Tato akce vyžaduje převod dat."
             form_msgbox.ShowDialog()
@@ -320,13 +324,13 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton22.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         tabNAV.SelectedPage = PAN_ABOUT
         RefreshSize()
     End Sub
 
     Private Sub KryptonButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton21.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         pbIntro.Visible = False
         HelpVsSearch = "Help"
         tabNAV.SelectedPage = PAN_HELP
@@ -346,7 +350,7 @@ Partial Public Class form_general
                 FileClose(1)
                 Dim x As New workIni.IniReader(My.Application.Info.DirectoryPath & "\dwn.ini")
                 netverze = x.ReadInteger("GLOBAL", "ver", 1)
-            Catch ex As Exception : netverze = 1
+            Catch ex As Exception : netverze = 1 : FileClose(1)
             End Try
 
         Catch ex As Exception : netverze = 1
@@ -427,6 +431,7 @@ Partial Public Class form_general
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbTemp.Click
         Dim newimg As System.Drawing.Bitmap = New Bitmap(pbTemp.Image)
         newimg.Save(My.Application.Info.DirectoryPath & "\logoTop\Top_X01.jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        newimg.Dispose()
 
     End Sub
 

@@ -16,7 +16,7 @@ Partial Public Class form_general
     ''' first, so nothing is deleted.
     ''' </summary>
     Private Sub KryptonButton3_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then
             form_msgbox.lbl_caption.Text = "Upozornění"
             CType(form_msgbox.lbl_msgbox, Label).Text = "Tato akce vyžaduje převod dat."
@@ -62,7 +62,7 @@ Partial Public Class form_general
     ''' page opens.
     ''' </summary>
     Private Sub KryptonButton2_Click(sender As Object, e As EventArgs) Handles btnNew.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then
             form_msgbox.lbl_caption.Text = "Upozornění"
             CType(form_msgbox.lbl_msgbox, Label).Text = "Tato akce vyžaduje převod dat."
@@ -294,11 +294,13 @@ Partial Public Class form_general
         Dim NewsStyle As FontStyle
 
         Try
+            ' The selection keeps its other styles; bold is set again below.
+            NewsStyle = NewsFont.Style And Not FontStyle.Bold
             ' Growth is allowed only below 50 and goes in steps of 2, so 49 becomes 51.
             If NewsFont.Size < 50 Then
                 If rtbox.SelectionFont.Bold = True Then
-                    ' NewsStyle is never assigned, so the new font is FontStyle.Regular. For bold
-                    ' text, KryptonButton6_Click_1 (bold) is called afterwards to make it bold again.
+                    ' For bold text, KryptonButton6_Click_1 (bold) is called afterwards to make it
+                    ' bold again.
                     rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
                     KryptonButton6_Click_1(Nothing, Nothing)
                 Else
@@ -324,6 +326,8 @@ Partial Public Class form_general
         Dim NewsStyle As FontStyle
 
         Try
+            ' The selection keeps its other styles; bold is set again below.
+            NewsStyle = NewsFont.Style And Not FontStyle.Bold
             ' Shrinking is allowed only above 5 and goes in steps of 2. For example, 6 becomes 4,
             ' and 5 stays as it is.
             If NewsFont.Size > 5 Then
@@ -345,6 +349,8 @@ Partial Public Class form_general
         Dim NewsStyle As FontStyle
 
         Try
+            ' The selection keeps its other styles; bold is set again below.
+            NewsStyle = NewsFont.Style And Not FontStyle.Bold
             ' This is the handler actually wired to KryptonButton4. It matches
             ' KryptonButton4_Click_1, with the same 50-point limit.
             If NewsFont.Size < 50 Then
@@ -370,13 +376,12 @@ Partial Public Class form_general
                 Dim newFontStyle As System.Drawing.FontStyle
 
                 If rtbox.SelectionFont.Bold = True Then
-                    newFontStyle = FontStyle.Regular
+                    newFontStyle = currentFont.Style And Not FontStyle.Bold
                 Else
-                    newFontStyle = FontStyle.Bold
+                    newFontStyle = currentFont.Style Or FontStyle.Bold
                 End If
 
-                ' The style is replaced entirely, so italic or underline on the selection is lost
-                ' when bold is toggled.
+                ' Only bold is toggled; italic or underline on the selection stays.
                 rtbox.SelectionFont = New Font(currentFont.FontFamily,
                                                currentFont.Size,
                                                newFontStyle)
@@ -407,17 +412,18 @@ Partial Public Class form_general
                 Dim lstrFilePath = My.Application.Info.DirectoryPath & "\pri.nt"
                 Dim lstrZipPath = My.Application.Info.DirectoryPath & "\prinote.dll"
 
-                Dim objZip As New ZipFile
-                With objZip
-                    .CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                    .Password = lstrPassword
-                    ' In DotNetZip, Password and Encryption apply to entries added after they are
-                    ' set, so both must come before AddFile.
-                    .Encryption = EncryptionAlgorithm.WinZipAes256
-                    ' The empty directory path stores pri.nt at the root of the archive.
-                    .AddFile(lstrFilePath, "")
-                    .Save(lstrZipPath)
-                End With
+                Using objZip As New ZipFile
+                    With objZip
+                        .CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                        .Password = lstrPassword
+                        ' In DotNetZip, Password and Encryption apply to entries added after they are
+                        ' set, so both must come before AddFile.
+                        .Encryption = EncryptionAlgorithm.WinZipAes256
+                        ' The empty directory path stores pri.nt at the root of the archive.
+                        .AddFile(lstrFilePath, "")
+                        .Save(lstrZipPath)
+                    End With
+                End Using
 
 
                 Try
@@ -460,17 +466,17 @@ Partial Public Class form_general
 
 
     Private Sub KryptonButton8_Click(sender As Object, e As EventArgs) Handles KryptonButton8.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         GenerovatVýpis_V3()
     End Sub
 
     Private Sub KryptonButton23_Click(sender As Object, e As EventArgs) Handles KryptonButton23.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         wbPrint.ShowPrintPreviewDialog()
     End Sub
 
     Private Sub KryptonButton24_Click(sender As Object, e As EventArgs) Handles KryptonButton24.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         wbPrint.ShowPrintDialog()
     End Sub
 
@@ -585,7 +591,7 @@ Partial Public Class form_general
                           <td></td>
                           <td></td>
                       </tr><tr>
-                          <td><strong><span style=""color: " & myColor & ";"">" & KategorieMinulá & "</span></strong></td>
+                          <td><strong><span style=""color: " & myColor & ";"">" & Net.WebUtility.HtmlEncode(KategorieMinulá) & "</span></strong></td>
                           <td></td>
                           <td></td>
                       </tr>"
@@ -598,14 +604,14 @@ Partial Public Class form_general
             ' Name, username and password are always written. Expiry, comment and url follow only
             ' when their boxes are checked.
             mojeData &= "<tr>
-                          <td><span style=""color: " & myColor & ";""> • </span>" & NazevItemu & "</td>
-                          <td>" & Decode(inipass.ReadString(NazevItemu, "Username", " ")) & "</td>
-                          <td>" & Decode(inipass.ReadString(NazevItemu, "Password", " ")) & "</td>"
+                          <td><span style=""color: " & myColor & ";""> • </span>" & Net.WebUtility.HtmlEncode(NazevItemu) & "</td>
+                          <td>" & Net.WebUtility.HtmlEncode(Decode(inipass.ReadString(NazevItemu, "Username", " "))) & "</td>
+                          <td>" & Net.WebUtility.HtmlEncode(Decode(inipass.ReadString(NazevItemu, "Password", " "))) & "</td>"
 
             ' The stored Expire value is compared as a number. A value other than 0 or 1 writes no
             ' expiry cell, and that row is one column short.
             If ChbExp.Checked = True And inipass.ReadString(NazevItemu, "Expire", 0) = 1 Then
-                mojeData &= "<td>" & inipass.ReadString(NazevItemu, "Date", "-/-") & "</td>"
+                mojeData &= "<td>" & Net.WebUtility.HtmlEncode(inipass.ReadString(NazevItemu, "Date", "-/-")) & "</td>"
 
             ElseIf ChbExp.Checked = True And inipass.ReadString(NazevItemu, "Expire", 0) = 0 Then
                 mojeData &= "<td>-</td>"
@@ -613,11 +619,11 @@ Partial Public Class form_general
             End If
 
             If chbCom.Checked = True Then
-                mojeData &= "<td><em>" & inipass.ReadString(NazevItemu, "Comment", " ") & "</em></td>"
+                mojeData &= "<td><em>" & Net.WebUtility.HtmlEncode(inipass.ReadString(NazevItemu, "Comment", " ")) & "</em></td>"
             End If
 
             If ChbUrl.Checked = True Then
-                mojeData &= "<td><em>" & inipass.ReadString(NazevItemu, "Url", " ") & "</em></td>"
+                mojeData &= "<td><em>" & Net.WebUtility.HtmlEncode(inipass.ReadString(NazevItemu, "Url", " ")) & "</em></td>"
             End If
 
 
@@ -654,7 +660,7 @@ Partial Public Class form_general
 
     Private Sub tbEditTitle_TextChanged(sender As Object, e As EventArgs) Handles tbEditTitle.TextChanged
 
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         ' An empty title clears every field, and the enabled state stays as it was.
         If tbEditTitle.Text = "" Then
             tbEditUrl.Text = ""

@@ -102,7 +102,7 @@ Partial Public Class form_general
 
     Private Sub KryptonButton10_Click(sender As Object, e As EventArgs) Handles KryptonButton10.Click
 
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         If chbBinarky.Checked = True And chbCisla.Checked = True Then chbBinarky.Checked = False
         If chbMalaPismena.Checked = True Or _
             chbVelkaPismena.Checked = True Or _
@@ -389,7 +389,7 @@ Partial Public Class form_general
 
 
     Private Sub btnEditUložitZměny_Click(sender As Object, e As EventArgs) Handles btnEditUložitZměny.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
 
 
         UložitZáznamNewName()
@@ -499,13 +499,14 @@ Partial Public Class form_general
                     inipass.DeleteSection(tbEditTitle.Text)
                 End If
                 ' vytvořit archiv
-                Dim ziparchive As New ZipFile
-                ziparchive.CompressionLevel = CompressionLevel.Level1
-                ziparchive.Password = form_login.tbHesloProVstup.Text
-                ziparchive.Encryption = EncryptionAlgorithm.WinZipAes256 ' Šifrování
-                ziparchive.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                ziparchive.AddFile(My.Application.Info.DirectoryPath & "\prinote.dll", "")
-                ziparchive.Save(CestaKHeslům) ' Definitivní uložení
+                Using ziparchive As New ZipFile
+                    ziparchive.CompressionLevel = CompressionLevel.Level1
+                    ziparchive.Password = form_login.tbHesloProVstup.Text
+                    ziparchive.Encryption = EncryptionAlgorithm.WinZipAes256 ' Šifrování
+                    ziparchive.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                    ziparchive.AddFile(My.Application.Info.DirectoryPath & "\prinote.dll", "")
+                    ziparchive.Save(CestaKHeslům) ' Definitivní uložení
+                End Using
 
                 If btnEditOprava.Text = "Převádím..." Then
                     Refresh()

@@ -36,7 +36,8 @@ Partial Public Class form_general
         End If
 
         ' When passfile.gpc already exists at the target, a Yes result only re-points the ini
-        ' entry to that file. Any other result moves the current file over it.
+        ' entry to that file, No (Nahradit) moves the current file over it, and a question closed
+        ' without an answer changes nothing.
         If nextkrok = True And My.Computer.FileSystem.FileExists(tbNewPath.Text & "\passfile.gpc") = True Then
             form_msg_quest.lbl_msgbox.Text = "Soubor v cílovém umístění již existuje."
             form_msg_quest.lbl_msgboxQ.Text = "Chcete se na něj pouze napojit nebo jej nahradit novým souborem?"
@@ -56,7 +57,7 @@ Partial Public Class form_general
                 form_msgbox.lbl_msgbox.Text = "Změna umístění uložena. Program musí být restartován."
                 form_msgbox.ShowDialog()
                 Application.Restart()
-            Else
+            ElseIf form_msg_quest.DialogResult = Windows.Forms.DialogResult.No Then
                 Try
                     ' The ini entry is written only after the move succeeds. If the move throws,
                     ' the old location stays in use.
@@ -136,7 +137,7 @@ Partial Public Class form_general
     Private Sub btnBackupRecovery_Click(sender As Object, e As EventArgs) Handles btnBackupRecovery.Click
         ' SecureAction runs before the selection is checked, so it runs even when nothing is
         ' selected.
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
 
         Dim SelectedFile As String
 
@@ -170,7 +171,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub btnBackupDelete_Click(sender As Object, e As EventArgs) Handles btnBackupDelete.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
 
         Dim SelectedFileDel As String = ""
 
@@ -333,7 +334,7 @@ Partial Public Class form_general
     End Sub
 
     Private Sub btnPřevést_Click(sender As Object, e As EventArgs) Handles btnPřevést.Click
-        SecureAction()
+        If Not SecureAction() Then Exit Sub
         tabNAV.SelectedPage = PAN_EDIT
     End Sub
 

@@ -5,8 +5,11 @@ Imports ComponentFactory.Krypton.Toolkit
 Public Class form_login
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono keeps the result of the last showing, so a window closed without a choice would
+        ' give that one again.
+        Me.DialogResult = Windows.Forms.DialogResult.None
 
-        form_general.tbTempTextChanged.Text = "OPAC" & Now.Second & Now.Millisecond
+        form_general.tbTempTextChanged.Text = "OPAC" & Guid.NewGuid().ToString()
 
         If KryptonLabel2.Width > KryptonBorderEdge2.Width Then
             form_general.KryptonManager1.GlobalPalette = form_general.KryptonPaletteMinimal
@@ -115,6 +118,6 @@ Public Class form_login
     End Sub
 
     Private Sub form_login_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
-        form_general.tbTempTextChanged.Text = "OPAC" & Now.Second & Now.Millisecond
+        form_general.tbTempTextChanged.Text = "OPAC" & Guid.NewGuid().ToString()
     End Sub
 End Class

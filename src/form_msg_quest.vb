@@ -1,9 +1,12 @@
 Imports ComponentFactory.Krypton.Toolkit
 Public Class form_msg_quest
   Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    ' A time-based value makes each write differ from the last, so the text box raises TextChanged
-    ' on every open and close.
-    form_general.tbTempTextChanged.Text = "OPAC" & Now.Second & Now.Millisecond
+    ' Mono keeps the result of the last showing, so a question closed without an answer would give
+    ' that one again.
+    Me.DialogResult = Windows.Forms.DialogResult.None
+    ' A new value makes each write differ from the last, so the text box raises TextChanged on every
+    ' open and close.
+    form_general.tbTempTextChanged.Text = "OPAC" & Guid.NewGuid().ToString()
 
     Me.MaximumSize = New Size(1500, 1500)
     Me.MinimumSize = New Size(365, 197)
@@ -44,6 +47,6 @@ Public Class form_msg_quest
   End Sub
 
   Private Sub form_msg_quest_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
-    form_general.tbTempTextChanged.Text = "OPAC" & Now.Second & Now.Millisecond
+    form_general.tbTempTextChanged.Text = "OPAC" & Guid.NewGuid().ToString()
   End Sub
 End Class

@@ -74,6 +74,14 @@ Public Class FileOptionsTests
                 Assert.Equal("Zadaná složka neexistuje.", missing())
 
                 Directory.CreateDirectory(folder)
+                ' A password file already there stays when the connect-or-replace question is closed unanswered,
+                ' and nothing is said until the move below.
+                File.WriteAllText(folder & "\passfile.gpc", "jiný soubor")
+                Answer(MyProject.Forms.form_msg_quest, Sub(quest) quest.Close())
+                Assert.Empty(ClosingMessages(Sub() main.btnSavePath.PerformClick()))
+                Assert.Equal("jiný soubor", File.ReadAllText(folder & "\passfile.gpc"))
+                Assert.True(File.Exists(main.CestaKHeslům))
+                File.Delete(folder & "\passfile.gpc")
                 Dim saved = NextMessage()
                 Assert.Throws(Of NotSupportedException)(Sub() main.btnSavePath.PerformClick())
                 Assert.Equal("Změna umístění uložena. Program musí být restartován.", saved())

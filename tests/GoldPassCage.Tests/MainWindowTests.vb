@@ -88,6 +88,21 @@ Public Class MainWindowTests
                 Assert.True(main.timSecure.Enabled)
                 Assert.True(dimmed < 1)
                 Assert.Equal(1, main.Opacity)
+
+                ' A check left with the cancel button ends the program, and the action that asked for it
+                ' does not go on to show the password.
+                SaveNewEntry(main, "Pošta", "jan.novak", "Tajne-heslo1", "E-maily")
+                main.lbZáznamy.SelectedNode = main.lbZáznamy.Nodes(0).Nodes(0)
+                For i = 1 To 20 : Tick(main.timSecure) : Next
+                Answer(MyProject.Forms.form_login, Sub(login) login.KryptonButton13.PerformClick())
+                Dim texts = ClosingMessages(Sub()
+                                                main.KryptonButton16.PerformClick()
+                                                ' Takes the end of the message loop that Application.Exit asked for.
+                                                Application.DoEvents()
+                                            End Sub)
+                Assert.Equal("Ověření neproběhlo úspěšně. Program bude ukončen.", texts(0))
+                Assert.True(main.IsDisposed)
+                Assert.NotEqual("Tajne-heslo1", main.tbPassword.Text)
                 ' The next start's login is a login again, not the check of the master password.
                 MyProject.Forms.form_login = Nothing
             End Sub)

@@ -63,6 +63,24 @@ Module Program
         Return Function() text
     End Function
 
+    ''' <summary>
+    ''' Runs the action and closes every message box that shows meanwhile, whichever window it is (Application.Exit
+    ''' closes the open ones and makes new ones); gives back their texts.
+    ''' </summary>
+    Function ClosingMessages(ByVal act As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Using closer As New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+            AddHandler closer.Tick, Sub()
+                                        For Each box In Application.OpenForms.OfType(Of form_msgbox)().ToList()
+                                            texts.Add(box.lbl_msgbox.Text)
+                                            box.KryptonButton1.PerformClick()
+                                        Next
+                                    End Sub
+            act()
+        End Using
+        Return texts
+    End Function
+
     ''' <summary>A first start in an empty data folder: the master password is set and the main window opens.</summary>
     Function FirstStart(ByVal password As String) As form_general
         MyProject.Forms.form_general = Nothing
