@@ -2,19 +2,6 @@ Imports Ionic.Zip
 
 Public Class FileOptionsTests
 
-    ''' <summary>Closes the next message boxes one after another and keeps their texts.</summary>
-    Private Function Messages(ByVal count As Integer) As List(Of String)
-        Dim texts As New List(Of String)
-        Dim answerNext As Action = Nothing
-        answerNext = Sub() Answer(MyProject.Forms.form_msgbox, Sub(box)
-                                                                   texts.Add(box.lbl_msgbox.Text)
-                                                                   If texts.Count < count Then answerNext()
-                                                                   box.KryptonButton1.PerformClick()
-                                                               End Sub)
-        answerNext()
-        Return texts
-    End Function
-
     Private Sub AnswerYes()
         Answer(MyProject.Forms.form_msg_quest, Sub(quest) quest.KryptonButton1.PerformClick())
     End Sub
@@ -37,8 +24,7 @@ Public Class FileOptionsTests
                 main.lbListZáloh.SelectedIndex = 0
                 Dim backup = DataFolder & "\" & main.User & "\Backup\" & main.lbListZáloh.Text
                 AnswerYes()
-                Dim restored = Messages(2)
-                main.btnBackupRecovery.PerformClick()
+                Dim restored = ClosingMessages(Sub() main.btnBackupRecovery.PerformClick())
                 Assert.Equal("Operace byla úspěšně dokončena. Program bude restartován.", restored(0))
                 Assert.Equal(File.ReadAllBytes(backup), File.ReadAllBytes(main.CestaKHeslům))
 
