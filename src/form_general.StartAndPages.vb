@@ -1,8 +1,6 @@
 Imports System.IO
 Imports Ionic.Zip
 Imports System.Security.Cryptography
-Imports Gold_PassCage.FunkceGeneral
-Imports Gold_PassCage.KOD
 
 Partial Public Class form_general
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
