@@ -20,7 +20,7 @@ Public Class UC_DataFile
         End If
     End Sub
 
-    Private Sub UC_DataFilevb_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+    Private Sub UC_DataFile_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Me.Visible = True Then
             NačteníZáloh()
             ' DataPath is stored per user. When no entry exists, the user's folder under the
@@ -41,10 +41,10 @@ Public Class UC_DataFile
         End If
     End Sub
 
-    Private Sub UC_DataFilevb_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub UC_DataFile_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Load reuses the visibility handler so the first display is filled. The handler ignores
         ' sender and e, so Nothing is fine.
-        UC_DataFilevb_VisibleChanged(Nothing, Nothing)
+        UC_DataFile_VisibleChanged(Nothing, Nothing)
 
         If form_general.RežimObnovy Then
             pbBackupHelp.Visible = True

@@ -588,7 +588,7 @@ Partial Public Class form_general
         btnCopy2.Visible = False
     End Sub
 
-    Private Sub KryptonHeader1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMessage.MouseDown
+    Private Sub btnMessage_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMessage.MouseDown
         ' The offset keeps the grab point under the cursor. For example, with the cursor at X 500
         ' and the window's Left at 420 the offset is 80, so moving the cursor to 600 puts Left at
         ' 520.
@@ -597,7 +597,7 @@ Partial Public Class form_general
         Drag(2) = Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub KryptonHeader1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMessage.MouseMove
+    Private Sub btnMessage_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMessage.MouseMove
         If Drag(0) = 1 Then
             ' Reaching the top-left screen corner ends the drag and runs KryptonButton14_Click
             ' instead of moving the window further.
@@ -612,7 +612,7 @@ Partial Public Class form_general
         End If
     End Sub
 
-    Private Sub KryptonHeader1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMessage.MouseUp
+    Private Sub btnMessage_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnMessage.MouseUp
         ' Ends the drag so later mouse moves over the header no longer move the window.
         Drag(0) = 0
     End Sub

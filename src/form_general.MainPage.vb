@@ -220,7 +220,7 @@ Partial Public Class form_general
             form_msg_quest.lbl_msgboxQ.Text = "Chcete uložit změny?"
             If form_msg_quest.ShowDialog() = Windows.Forms.DialogResult.Yes Then
 
-                KryptonButton7_Click_1(Nothing, Nothing)
+                btnSavenote_Click(Nothing, Nothing)
                 tabNAV.SelectedPage = PAN_GENERAL
             Else
                 Try : My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\pri.nt")
@@ -241,7 +241,7 @@ Partial Public Class form_general
 
     End Sub
 
-    Private Sub KryptonHeader1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles btnMessage.Paint
+    Private Sub btnMessage_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles btnMessage.Paint
 
     End Sub
 
@@ -428,7 +428,7 @@ Partial Public Class form_general
     End Sub
 
     ' #logo #čelo #top #banner
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbTemp.Click
+    Private Sub pbTemp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbTemp.Click
         Dim newimg As System.Drawing.Bitmap = New Bitmap(pbTemp.Image)
         newimg.Save(My.Application.Info.DirectoryPath & "\logoTop\Top_X01.jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
         newimg.Dispose()

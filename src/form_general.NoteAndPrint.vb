@@ -12,10 +12,9 @@ Partial Public Class form_general
 #Region "PRINT PAGE"
 
     ''' <summary>
-    ''' This handler is wired to btnDelete. While btnPřevést is shown, the data must be converted
-    ''' first, so nothing is deleted.
+    ''' While btnPřevést is shown, the data must be converted first, so nothing is deleted.
     ''' </summary>
-    Private Sub KryptonButton3_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
         If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then
             form_msgbox.lbl_caption.Text = "Upozornění"
@@ -58,10 +57,9 @@ Partial Public Class form_general
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to btnNew. The same conversion guard as delete applies before the edit
-    ''' page opens.
+    ''' The same conversion guard as delete applies before the edit page opens.
     ''' </summary>
-    Private Sub KryptonButton2_Click(sender As Object, e As EventArgs) Handles btnNew.Click
+    Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then
             form_msgbox.lbl_caption.Text = "Upozornění"
@@ -97,7 +95,7 @@ Partial Public Class form_general
     End Sub
 
 
-    Private Sub KryptonGroup1_Panel_Paint(sender As Object, e As PaintEventArgs) Handles KryptonGroup1.Paint
+    Private Sub KryptonGroup1_Paint(sender As Object, e As PaintEventArgs) Handles KryptonGroup1.Paint
 
     End Sub
 
@@ -238,7 +236,7 @@ Partial Public Class form_general
     ''' After the clipboard is cleared, the button hides and timClip starts watching for new
     ''' content.
     ''' </summary>
-    Private Sub KryptonButton4_Click(sender As Object, e As EventArgs) Handles btnClearClipboard.Click
+    Private Sub btnClearClipboard_Click(sender As Object, e As EventArgs) Handles btnClearClipboard.Click
         Try
             My.Computer.Clipboard.Clear()
             btnClearClipboard.Visible = False
@@ -393,7 +391,7 @@ Partial Public Class form_general
         rtbox.Focus()
     End Sub
 
-    Private Sub KryptonButton7_Click_1(sender As Object, e As EventArgs) Handles btnSavenote.Click
+    Private Sub btnSavenote_Click(sender As Object, e As EventArgs) Handles btnSavenote.Click
         Try
             ' An existing pri.nt is removed first. A missing file only raises an exception that is
             ' ignored.
@@ -456,7 +454,7 @@ Partial Public Class form_general
         tabNAV.SelectedPage = PAN_GENERAL
     End Sub
 
-    Private Sub KryptonColorButton2_SelectedColorChanged(sender As Object, e As ColorEventArgs) Handles btnColorPrint.SelectedColorChanged
+    Private Sub btnColorPrint_SelectedColorChanged(sender As Object, e As ColorEventArgs) Handles btnColorPrint.SelectedColorChanged
         Try
             Colored()
         Catch ex As Exception

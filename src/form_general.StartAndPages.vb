@@ -127,7 +127,7 @@ Partial Public Class form_general
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form_general_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         tabNAV.NavigatorMode = ComponentFactory.Krypton.Navigator.NavigatorMode.Panel
         tabNAV.SelectedPage = PAN_GENERAL

@@ -4,7 +4,7 @@ Imports ComponentFactory.Krypton.Toolkit
 
 Public Class form_login
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form_login_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono keeps the result of the last showing, so a window closed without a choice would
         ' give that one again.
         Me.DialogResult = Windows.Forms.DialogResult.None

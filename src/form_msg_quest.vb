@@ -1,6 +1,6 @@
 Imports ComponentFactory.Krypton.Toolkit
 Public Class form_msg_quest
-  Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub form_msg_quest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' Mono keeps the result of the last showing, so a question closed without an answer would give
     ' that one again.
     Me.DialogResult = Windows.Forms.DialogResult.None
