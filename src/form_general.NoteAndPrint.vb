@@ -18,8 +18,8 @@ Partial Public Class form_general
         If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then
             form_msgbox.lbl_caption.Text = "Upozornění"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Tato akce vyžaduje převod dat."
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Tato akce vyžaduje převod dat."
+            form_msgbox.ShowDialog()
             Exit Sub
         End If
 
@@ -29,15 +29,15 @@ Partial Public Class form_general
         ' names no stored entry, and the delete is refused.
         If inipass.ReadString(tbTitle.Text, "Username", "XX-XX") = "XX-XX" Then
             form_msgbox.lbl_caption.Text = "Chyba"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Nejprve vyberte záznam, který chcete smazat."
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Nejprve vyberte záznam, který chcete smazat."
+            form_msgbox.ShowDialog()
             Exit Sub
         End If
 
 
-        CType(form_msg_quest.lbl_msgbox, Label).Text = "Bylo vyvoláno smazání záznamu " & tbTitle.Text & "."
-        CType(form_msg_quest.lbl_msgboxQ, Label).Text = "Opravdu chcete smazat tento záznam?"
-        If CType(form_msg_quest, Form).ShowDialog = DialogResult.Yes Then
+        form_msg_quest.lbl_msgbox.Text = "Bylo vyvoláno smazání záznamu " & tbTitle.Text & "."
+        form_msg_quest.lbl_msgboxQ.Text = "Opravdu chcete smazat tento záznam?"
+        If form_msg_quest.ShowDialog = DialogResult.Yes Then
             btnEditOprava.Text = "Mazání..."
             ' The section is removed before UložitZáznamNewName runs, so that call already sees
             ' the entry gone.
@@ -63,8 +63,8 @@ Partial Public Class form_general
         If Not SecureAction() Then Exit Sub
         If btnPřevést.Visible = True Then
             form_msgbox.lbl_caption.Text = "Upozornění"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Tato akce vyžaduje převod dat."
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Tato akce vyžaduje převod dat."
+            form_msgbox.ShowDialog()
             Exit Sub
         End If
 
@@ -102,8 +102,8 @@ Partial Public Class form_general
     Private Sub KryptonLabel3_Click(sender As Object, e As EventArgs) Handles KryptonLabel3.Click
         If My.Computer.Keyboard.ShiftKeyDown = True And tbTitle.Text = "data" Then
             form_msgbox.lbl_caption.Text = "Jednorázově zpřístupněno"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Přímé otevření datového souboru"
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Přímé otevření datového souboru"
+            form_msgbox.ShowDialog()
 
             Try
                 My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Desktop & "\data.ini")
@@ -435,15 +435,15 @@ Partial Public Class form_general
 
             Catch ex As Exception
                 form_msgbox.lbl_caption.Text = "Chyba"
-                CType(form_msgbox.lbl_msgbox, Label).Text = "Nepodařilo se uložit soukromou poznámku."
-                CType(form_msgbox, Form).ShowDialog()
+                form_msgbox.lbl_msgbox.Text = "Nepodařilo se uložit soukromou poznámku."
+                form_msgbox.ShowDialog()
             End Try
 
 
         Catch ex As Exception
             form_msgbox.lbl_caption.Text = "Chyba"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Poznámku se nepodařilo uložit."
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Poznámku se nepodařilo uložit."
+            form_msgbox.ShowDialog()
             Exit Try
         End Try
 
@@ -565,8 +565,8 @@ Partial Public Class form_general
 
         If Me.lbTempItems.Items.Count = 0 Then
             form_msgbox.lbl_caption.Text = "Upozornění"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Nelze vytvořit výpis, protože neexistují žádné záznamy."
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Nelze vytvořit výpis, protože neexistují žádné záznamy."
+            form_msgbox.ShowDialog()
             Exit Sub
         End If
 
@@ -733,9 +733,9 @@ Partial Public Class form_general
         form_msgbox.lbl_caption.Text = "Zadejte nový název"
         ' The text "input" is placed in lbl_msgbox before the dialog opens. The entered name is
         ' read back from form_general.InputTemp after it closes.
-        CType(form_msgbox.lbl_msgbox, Label).Text = "input"
+        form_msgbox.lbl_msgbox.Text = "input"
         form_msgbox.tbTitle.Text = tbEditTitle.Text
-        CType(form_msgbox, Form).ShowDialog()
+        form_msgbox.ShowDialog()
         tbEditTitleNew.Text = Me.InputTemp
         tbEditTitle.Visible = False
         tbEditTitleNew.Visible = True
@@ -755,8 +755,8 @@ Partial Public Class form_general
             tbEditUrl.Text = My.Computer.Clipboard.GetText()
         Catch ex As Exception
             form_msgbox.lbl_caption.Text = "Chyba"
-            CType(form_msgbox.lbl_msgbox, Label).Text = "Operace se schránkou selhala."
-            CType(form_msgbox, Form).ShowDialog()
+            form_msgbox.lbl_msgbox.Text = "Operace se schránkou selhala."
+            form_msgbox.ShowDialog()
             Exit Sub
         End Try
     End Sub
