@@ -107,8 +107,7 @@ Partial Public Class form_general
     Function SecureAction() As Boolean
         If btnSecure.Visible = True And btnSecure.Text = "Uzamknuto" Then
             form_login.KryptonLabel2.Text = "Ověření hlavního hesla"
-            Dim ID As Integer = form_login.ShowDialog()
-            If ID = 1 Then
+            If form_login.ShowDialog() = DialogResult.OK Then
                 SecureTimer = 20
                 timSecure.Enabled = True
                 btnSecure.Visible = False

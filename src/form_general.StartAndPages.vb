@@ -202,10 +202,10 @@ Partial Public Class form_general
                 End Using
             End If
         Else
-            Dim loginResult As Integer = form_login.ShowDialog()
-            If loginResult = 1 Then
+            Dim loginResult As DialogResult = form_login.ShowDialog()
+            If loginResult = DialogResult.OK Then
 
-            ElseIf loginResult = 4 Then
+            ElseIf loginResult = DialogResult.Retry Then
                 btnBack.Enabled = False
                 RežimObnovy = True
                 tabNAV.SelectedPage = PAN_FILE

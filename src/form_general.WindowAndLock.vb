@@ -18,7 +18,7 @@ Partial Public Class form_general
     ' Adresu, soubor nebo složku otevře program, který k nim systém určil; shell Mona na Linuxu
     ' nic nepředá, proto tam jde cesta (s "/" místo "\") přímo xdg-open (xdg-utils)
     Sub ShellOpen(ByVal target As String)
-        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", Chr(34) & target.Replace("\", "/") & Chr(34)) Else Process.Start(target)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", ControlChars.Quote & target.Replace("\", "/") & ControlChars.Quote) Else Process.Start(target)
     End Sub
 
     Private Sub KryptonButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click
