@@ -30,10 +30,9 @@ Public Class UC_PriNote
     End Sub
 
     Sub UložitZáznam()
-        Dim name As String = CestaKHeslům
         Dim aaa As Boolean = True
 
-        Using zip As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(name)
+        Using zip As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(CestaKHeslům)
             zip.Password = form_login.tbHesloProVstup.Text
             Dim graphicsFile As Ionic.Zip.ZipEntry
             For Each graphicsFile In zip

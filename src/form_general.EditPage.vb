@@ -49,10 +49,8 @@ Partial Public Class form_general
     Public Sub EncryptUsernamePassword()
         Dim gpc_mainkey As String = "ENCRYPTION_KEY_PLACEHOLDER"
         Dim des As New Simple3Des(gpc_mainkey)
-        Dim CipherText As String = des.EncryptData(inipass.ReadString(tbEditTitle.Text, "Username", ""))
-        tbEditUsername.Text = CipherText
-        CipherText = des.EncryptData(inipass.ReadString(tbEditTitle.Text, "Password", ""))
-        tbEditPassword.Text = CipherText
+        tbEditUsername.Text = des.EncryptData(inipass.ReadString(tbEditTitle.Text, "Username", ""))
+        tbEditPassword.Text = des.EncryptData(inipass.ReadString(tbEditTitle.Text, "Password", ""))
     End Sub
 
     Private Sub btnEditPaste1_Click(sender As Object, e As EventArgs) Handles btnEditPaste1.Click
@@ -441,9 +439,8 @@ Partial Public Class form_general
 
         End Try
 
-        Dim CestaKheslumTemp = CestaKHeslům
         Dim CanContinue As Boolean = True
-        Using zip As ZipFile = ZipFile.Read(CestaKheslumTemp)
+        Using zip As ZipFile = ZipFile.Read(CestaKHeslům)
             zip.Password = form_login.tbHesloProVstup.Text
             For Each e As ZipEntry In zip
                 Try
@@ -541,10 +538,8 @@ Partial Public Class form_general
     Public Sub EncryptUsernamePasswordFromBoxes()
         Dim gpc_mainkey As String = "ENCRYPTION_KEY_PLACEHOLDER"
         Dim des As New Simple3Des(gpc_mainkey)
-        Dim CipherText As String = des.EncryptData(tbEditUsername.Text)
-        tbEditUsername.Text = CipherText
-        CipherText = des.EncryptData(tbEditPassword.Text)
-        tbEditPassword.Text = CipherText
+        tbEditUsername.Text = des.EncryptData(tbEditUsername.Text)
+        tbEditPassword.Text = des.EncryptData(tbEditPassword.Text)
     End Sub
 
     Private Sub btnOpenPath_Click(sender As Object, e As EventArgs) Handles btnOpenPath.Click

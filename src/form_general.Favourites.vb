@@ -17,15 +17,14 @@ Partial Public Class form_general
             My.Computer.FileSystem.CreateDirectory(PictTopFolder)
             Dim img As Image = My.Computer.Clipboard.GetImage
             pbTemp.Image = img
-            ' The resized copy is built from the picture box's image, then replaces it, so pbTemp
-            ' ends up showing the thumbnail.
-            Dim imgDD As Image = pbTemp.Image
 
             ' Get bitmap aspect ratio (width / height)
             Dim aspectRatio As Single = img.Width / img.Height
 
             ' Proportional width and height
-            pbTemp.Image = New Bitmap(imgDD, 70, CInt(70 / aspectRatio))
+            ' The resized copy is built from the picture box's image, then replaces it, so pbTemp
+            ' ends up showing the thumbnail.
+            pbTemp.Image = New Bitmap(pbTemp.Image, 70, CInt(70 / aspectRatio))
             ' Hides the intro picture once a thumbnail has been produced.
             pbIntro.Visible = False
             Try

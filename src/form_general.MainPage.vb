@@ -125,7 +125,6 @@ Partial Public Class form_general
 
     Function Decode(ByVal coded As String) As String
 
-        Dim PlainText As String = coded
         ' Create a new instance of the Simple3Des class
         ' passing the key value to the constructor
         Dim DesKey As String = "ENCRYPTION_KEY_PLACEHOLDER"
@@ -134,8 +133,7 @@ Partial Public Class form_general
         End If
         ' Decrypt the stored text and return it to this routine
         Try
-            Dim encryptedText = DES.DecryptData(PlainText)
-            Return encryptedText
+            Return DES.DecryptData(coded)
         Catch ex As System.Security.Cryptography.CryptographicException
             Return "*!* " & coded
         End Try

@@ -406,20 +406,16 @@ Partial Public Class form_general
 
 
             Try
-                Dim lstrPassword = "gpc41+MasterPassNote"
-                Dim lstrFilePath = My.Application.Info.DirectoryPath & "\pri.nt"
-                Dim lstrZipPath = My.Application.Info.DirectoryPath & "\prinote.dll"
-
                 Using objZip As New ZipFile
                     With objZip
                         .CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                        .Password = lstrPassword
+                        .Password = "gpc41+MasterPassNote"
                         ' In DotNetZip, Password and Encryption apply to entries added after they are
                         ' set, so both must come before AddFile.
                         .Encryption = EncryptionAlgorithm.WinZipAes256
                         ' The empty directory path stores pri.nt at the root of the archive.
-                        .AddFile(lstrFilePath, "")
-                        .Save(lstrZipPath)
+                        .AddFile(My.Application.Info.DirectoryPath & "\pri.nt", "")
+                        .Save(My.Application.Info.DirectoryPath & "\prinote.dll")
                     End With
                 End Using
 
@@ -516,11 +512,7 @@ Partial Public Class form_general
     ''' R=10, G=255, B=0 gives "#0AFF00". Alpha is ignored.
     ''' </summary>
     Private Function GetHexColor(ByVal colorObj As Color) As String
-        Dim hexColor As String
-
-        hexColor = "#" & Hex(colorObj.R).PadLeft(2, "0"c) & Hex(colorObj.G).PadLeft(2, "0"c) & Hex(colorObj.B).PadLeft(2, "0"c)
-
-        Return hexColor
+        Return "#" & Hex(colorObj.R).PadLeft(2, "0"c) & Hex(colorObj.G).PadLeft(2, "0"c) & Hex(colorObj.B).PadLeft(2, "0"c)
     End Function
 
 

@@ -27,9 +27,7 @@ Partial Public Class form_general
             GenerovatVýpis_V3()
         ElseIf tabNAV.SelectedPage.Name = "PAN_NOTE" Then
             Try
-                Dim ArchiveName As String = My.Application.Info.DirectoryPath & "\prinote.dll"
-                Dim ExtractDir As String = My.Application.Info.DirectoryPath
-                Using zip As ZipFile = ZipFile.Read(ArchiveName)
+                Using zip As ZipFile = ZipFile.Read(My.Application.Info.DirectoryPath & "\prinote.dll")
                     zip.Password = "gpc41+MasterPassNote"
                     Dim e2 As ZipEntry
                     For Each e2 In zip
@@ -66,8 +64,7 @@ Partial Public Class form_general
 
                 Try
 
-                    Dim fiSettings As IO.FileAttributes = IO.FileAttributes.Hidden
-                    File.SetAttributes(My.Application.Info.DirectoryPath & "\pri.nt", fiSettings)
+                    File.SetAttributes(My.Application.Info.DirectoryPath & "\pri.nt", IO.FileAttributes.Hidden)
 
                 Catch ex As Exception
 

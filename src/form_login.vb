@@ -23,8 +23,6 @@ Public Class form_login
         tbHesloProVstup.Focus()
     End Sub
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
-        Dim cestaZipu As String
-        Dim cestaOut As String
         If Me.tbHesloProVstup.Text = "" Then
             form_msgbox.lbl_caption.Text = "Chyba"
             form_msgbox.lbl_msgbox.Text = "Chybné heslo"
@@ -33,10 +31,7 @@ Public Class form_login
             Me.tbHesloProVstup.Focus()
             Exit Sub
         End If
-        cestaZipu = form_general.CestaKHeslům
-        cestaOut = My.Application.Info.DirectoryPath
-
-        Using zip As ZipFile = ZipFile.Read(cestaZipu)
+        Using zip As ZipFile = ZipFile.Read(form_general.CestaKHeslům)
             If tbHesloProVstup.Text <> "" Then
                 zip.Password = tbHesloProVstup.Text
             Else
@@ -68,14 +63,12 @@ Public Class form_login
         End Using
 
         Try
-            Dim attrib As FileAttributes = FileAttributes.Hidden
-            File.SetAttributes(My.Application.Info.DirectoryPath & "\pass.dll", attrib)
+            File.SetAttributes(My.Application.Info.DirectoryPath & "\pass.dll", FileAttributes.Hidden)
         Catch ex As Exception
         End Try
 
         Try
-            Dim attrib As FileAttributes = FileAttributes.Hidden
-            File.SetAttributes(My.Application.Info.DirectoryPath & "\prinote.dll", attrib)
+            File.SetAttributes(My.Application.Info.DirectoryPath & "\prinote.dll", FileAttributes.Hidden)
         Catch ex As Exception
         End Try
 
