@@ -58,8 +58,8 @@ Public Class UC_DataFile
         ' is left as it is.
         My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\")
         Dim CestaKZálohám As String = My.Application.Info.DirectoryPath & "\" & form_general.User & "\Backup\"
-        Dim i As Integer = My.Computer.FileSystem.GetFiles(CestaKZálohám).Count
-        For index = 1 To i Step 1
+        Dim fileCount As Integer = My.Computer.FileSystem.GetFiles(CestaKZálohám).Count
+        For index = 1 To fileCount Step 1
             ' Only bare file names are listed, and the delete and restore handlers add the user's
             ' Backup folder back in front. With an empty folder the loop does not run.
             lbListZáloh.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(CestaKZálohám)(index - 1)).Name)

@@ -30,17 +30,17 @@ Public Class UC_PriNote
     End Sub
 
     Sub UložitZáznam()
-        Dim aaa As Boolean = True
+        Dim CanContinue As Boolean = True
 
         Using zip As Ionic.Zip.ZipFile = Ionic.Zip.ZipFile.Read(CestaKHeslům)
             zip.Password = form_login.tbHesloProVstup.Text
-            Dim graphicsFile As Ionic.Zip.ZipEntry
-            For Each graphicsFile In zip
+            Dim entry As Ionic.Zip.ZipEntry
+            For Each entry In zip
                 Try
                     Try
-                        aaa = False
-                        graphicsFile.Extract(My.Application.Info.DirectoryPath & "\test", Ionic.Zip.ExtractExistingFileAction.OverwriteSilently)
-                        aaa = True
+                        CanContinue = False
+                        entry.Extract(My.Application.Info.DirectoryPath & "\test", Ionic.Zip.ExtractExistingFileAction.OverwriteSilently)
+                        CanContinue = True
                         My.Computer.FileSystem.DeleteDirectory(My.Application.Info.DirectoryPath & "\test", FileIO.DeleteDirectoryOption.DeleteAllContents)
                     Catch ex As Exception
                         MsgBox("Chybné hlavní heslo")
@@ -49,7 +49,7 @@ Public Class UC_PriNote
                 End Try
             Next
         End Using
-        If aaa = False Then Exit Sub
+        If CanContinue = False Then Exit Sub
 
         Try
             Using zip As New Ionic.Zip.ZipFile

@@ -224,12 +224,12 @@ Partial Public Class form_general
         ' CreateDirectory does nothing when the folder exists. It ensures GetFiles below never
         ' fails on a missing Backup folder, so an empty folder gives an empty list.
         My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\")
-        Dim destFile As String = My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\"
-        Dim fileCount As Integer = My.Computer.FileSystem.GetFiles(destFile).Count
+        Dim backupFolder As String = My.Application.Info.DirectoryPath & "\" & Me.User & "\Backup\"
+        Dim fileCount As Integer = My.Computer.FileSystem.GetFiles(backupFolder).Count
         For fileCounter As Integer = 1 To fileCount
             ' Only the file name is stored. Restore and delete rebuild the full path from the
             ' Backup folder, and fileCounter is 1-based, hence the - 1.
-            lbListZáloh.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(destFile)(fileCounter - 1)).Name)
+            lbListZáloh.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(backupFolder)(fileCounter - 1)).Name)
         Next
         ' The items are copied into an ArrayList so the list can be cleared and refilled in
         ' reversed order.

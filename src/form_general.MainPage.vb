@@ -345,8 +345,8 @@ Partial Public Class form_general
                 FileOpen(1, My.Application.Info.DirectoryPath & "\dwn.ini", OpenMode.Input)
                 netverze = LineInput(1)
                 FileClose(1)
-                Dim x As New workIni.IniReader(My.Application.Info.DirectoryPath & "\dwn.ini")
-                netverze = x.ReadInteger("GLOBAL", "ver", 1)
+                Dim dwn As New workIni.IniReader(My.Application.Info.DirectoryPath & "\dwn.ini")
+                netverze = dwn.ReadInteger("GLOBAL", "ver", 1)
             Catch ex As Exception : netverze = 1 : FileClose(1)
             End Try
 
@@ -369,18 +369,18 @@ Partial Public Class form_general
             End If
         End If
 
-        Dim listItem(1) As Integer
+        Dim infoVer(1) As Integer
 
         Dim dwn As New workIni.IniReader(My.Application.Info.DirectoryPath & "\dwn.ini")
-        listItem(0) = dwn.ReadInteger("INFO", "ver", 1)
-        listItem(1) = ini.ReadInteger("INFO", "ver", 1)
+        infoVer(0) = dwn.ReadInteger("INFO", "ver", 1)
+        infoVer(1) = ini.ReadInteger("INFO", "ver", 1)
 
-        If listItem(0) > listItem(1) Then
+        If infoVer(0) > infoVer(1) Then
             btnInfo.Visible = True
 
         Else
             If dwn.ReadInteger("INFO", "ver", 1) = 1 Then ' 1 je pri inernet error
-            ElseIf listItem(0) < listItem(1) Then
+            ElseIf infoVer(0) < infoVer(1) Then
                 btnInfo.Visible = True
             End If
 

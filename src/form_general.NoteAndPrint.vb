@@ -288,21 +288,21 @@ Partial Public Class form_general
 
         ' SelectionFont is Nothing when the selection mixes fonts. The resulting exception is
         ' caught, and nothing changes.
-        Dim NewsFont As Font = rtbox.SelectionFont
-        Dim NewsStyle As FontStyle
+        Dim selectedFont As Font = rtbox.SelectionFont
+        Dim fontStyleNew As FontStyle
 
         Try
             ' The selection keeps its other styles; bold is set again below.
-            NewsStyle = NewsFont.Style And Not FontStyle.Bold
+            fontStyleNew = selectedFont.Style And Not FontStyle.Bold
             ' Growth is allowed only below 50 and goes in steps of 2, so 49 becomes 51.
-            If NewsFont.Size < 50 Then
+            If selectedFont.Size < 50 Then
                 If rtbox.SelectionFont.Bold = True Then
                     ' For bold text, KryptonButton6_Click_1 (bold) is called afterwards to make it
                     ' bold again.
-                    rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
+                    rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size + 2, fontStyleNew)
                     KryptonButton6_Click_1(Nothing, Nothing)
                 Else
-                    rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
+                    rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size + 2, fontStyleNew)
                 End If
             End If
         Catch ex As Exception
@@ -320,20 +320,20 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton5_Click_1(sender As Object, e As EventArgs) Handles KryptonButton5.Click
-        Dim NewsFont As Font = rtbox.SelectionFont
-        Dim NewsStyle As FontStyle
+        Dim selectedFont As Font = rtbox.SelectionFont
+        Dim fontStyleNew As FontStyle
 
         Try
             ' The selection keeps its other styles; bold is set again below.
-            NewsStyle = NewsFont.Style And Not FontStyle.Bold
+            fontStyleNew = selectedFont.Style And Not FontStyle.Bold
             ' Shrinking is allowed only above 5 and goes in steps of 2. For example, 6 becomes 4,
             ' and 5 stays as it is.
-            If NewsFont.Size > 5 Then
+            If selectedFont.Size > 5 Then
                 If rtbox.SelectionFont.Bold = True Then
-                    rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size - 2, NewsStyle)
+                    rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size - 2, fontStyleNew)
                     KryptonButton6_Click_1(Nothing, Nothing)
                 Else
-                    rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size - 2, NewsStyle)
+                    rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size - 2, fontStyleNew)
                 End If
             End If
         Catch ex As Exception
@@ -343,20 +343,20 @@ Partial Public Class form_general
     End Sub
 
     Private Sub KryptonButton4_Click_2(sender As Object, e As EventArgs) Handles KryptonButton4.Click
-        Dim NewsFont As Font = rtbox.SelectionFont
-        Dim NewsStyle As FontStyle
+        Dim selectedFont As Font = rtbox.SelectionFont
+        Dim fontStyleNew As FontStyle
 
         Try
             ' The selection keeps its other styles; bold is set again below.
-            NewsStyle = NewsFont.Style And Not FontStyle.Bold
+            fontStyleNew = selectedFont.Style And Not FontStyle.Bold
             ' This is the handler actually wired to KryptonButton4. It matches
             ' KryptonButton4_Click_1, with the same 50-point limit.
-            If NewsFont.Size < 50 Then
+            If selectedFont.Size < 50 Then
                 If rtbox.SelectionFont.Bold = True Then
-                    rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
+                    rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size + 2, fontStyleNew)
                     KryptonButton6_Click_1(Nothing, Nothing)
                 Else
-                    rtbox.SelectionFont = New Font(NewsFont.FontFamily, NewsFont.Size + 2, NewsStyle)
+                    rtbox.SelectionFont = New Font(selectedFont.FontFamily, selectedFont.Size + 2, fontStyleNew)
                 End If
             End If
         Catch ex As Exception
