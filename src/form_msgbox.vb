@@ -35,8 +35,7 @@ Public Class form_msgbox
     End Sub
 
     Private Sub form_msgbox_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
-        ' A time-based value, so the text normally changes and the main window's TextChanged fires
-        ' as the close signal.
+        ' A new value, so the text changes and the main window's TextChanged fires as the close signal.
         form_general.tbTempTextChanged.Text = "OPAC" & Guid.NewGuid().ToString()
     End Sub
 
