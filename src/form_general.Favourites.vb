@@ -57,8 +57,6 @@ Partial Public Class form_general
             ' the file is no picture) and a later Ctrl-click delete or Shift-click overwrite can reach it.
             Using fs As New FileStream(PictTopFolder & "\imgTOPX01.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop01.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             ' A slot with no picture file lands here and shows no image.
@@ -67,8 +65,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX02.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop02.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop02.Values.Image = Nothing
@@ -76,8 +72,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX03.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop03.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop03.Values.Image = Nothing
@@ -85,8 +79,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX04.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop04.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop04.Values.Image = Nothing
@@ -94,8 +86,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX05.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop05.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop05.Values.Image = Nothing
@@ -103,8 +93,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX06.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop06.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop06.Values.Image = Nothing
@@ -112,8 +100,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX07.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop07.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop07.Values.Image = Nothing
@@ -121,8 +107,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX08.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop08.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop08.Values.Image = Nothing
@@ -130,8 +114,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX09.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop09.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop09.Values.Image = Nothing
@@ -139,8 +121,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX10.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop10.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop10.Values.Image = Nothing
@@ -148,8 +128,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX11.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop11.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop11.Values.Image = Nothing
@@ -157,8 +135,6 @@ Partial Public Class form_general
         Try
             Using fs As New FileStream(PictTopFolder & "\imgTOPX12.jpg", FileMode.Open), picture As Image = Image.FromStream(fs)
                 btnTop12.Values.Image = New Bitmap(picture)
-                fs.Close()
-                fs.Dispose()
             End Using
         Catch ex As Exception
             btnTop12.Values.Image = Nothing
