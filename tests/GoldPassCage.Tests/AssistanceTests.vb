@@ -1,6 +1,5 @@
 Imports System.Drawing
 Imports System.Reflection
-Imports System.Threading
 
 Public Class AssistanceTests
 
@@ -18,9 +17,6 @@ Public Class AssistanceTests
                 main.LoadItems()
                 main.tbTitle.SelectedItem = "Banka"
 
-                ' xdg-open hands the address to $BROWSER; this one only makes a folder named by it.
-                Dim opened = Path.Combine(Path.GetTempPath(), "gpc-browser" & Now.Ticks)
-                Environment.SetEnvironmentVariable("BROWSER", "mkdir -p " & opened & "/%s")
                 Dim shownPassword As String = Nothing, username As String = Nothing, password As String = Nothing
                 Dim corner As Point
                 Answer(MyProject.Forms.form_assistance, Sub(assistant)
@@ -33,8 +29,7 @@ Public Class AssistanceTests
                                                             assistant.btnClose.PerformClick()
                                                         End Sub)
                 ' Offline() disables KryptonButton1, so its handler is called as its click would call it.
-                GetType(form_general).GetMethod("KryptonButton1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, {Nothing, EventArgs.Empty})
-                Environment.SetEnvironmentVariable("BROWSER", Nothing)
+                Dim opened = HandedOn("https://banka.example", Sub() GetType(form_general).GetMethod("KryptonButton1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main, {Nothing, EventArgs.Empty}))
 
                 Assert.Equal("Heslo-asistenta2", shownPassword)
                 Assert.Equal(New Point(Screen.PrimaryScreen.WorkingArea.Width, Screen.PrimaryScreen.WorkingArea.Height), corner)
@@ -42,8 +37,7 @@ Public Class AssistanceTests
                 Assert.Equal("Heslo-asistenta2", password)
                 Assert.True(main.tbPassword.UseSystemPasswordChar)
                 Assert.NotEqual("Heslo-asistenta2", main.tbPassword.Text)
-                Assert.True(SpinWait.SpinUntil(Function() Directory.Exists(Path.Combine(opened, "https:", "banka.example")), 5000))
-                Directory.Delete(opened, True)
+                Assert.True(opened)
             End Sub)
     End Sub
 

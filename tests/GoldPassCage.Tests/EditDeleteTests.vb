@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class EditDeleteTests
 
     <Fact>
@@ -80,7 +78,7 @@ Public Class EditDeleteTests
                 Dim main = Program.FirstStart("heslo1")
                 Assert.True(main.timClip.Enabled)
                 Clipboard.SetText("jan.novak")
-                GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.timClip, {EventArgs.Empty})
+                Tick(main.timClip)
                 Assert.True(main.btnClearClipboard.Visible)
                 main.btnClearClipboard.PerformClick()
                 Assert.False(Clipboard.ContainsText())

@@ -1,12 +1,6 @@
 Imports System.Drawing
-Imports System.Reflection
 
 Public Class MainWindowTests
-
-    ''' <summary>Raises a timer's Tick as the timer itself does.</summary>
-    Private Sub Tick(ByVal timer As Timer)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
-    End Sub
 
     Private Sub WaitForActivationCheck(ByVal main As form_general)
         Dim watch = Diagnostics.Stopwatch.StartNew()
@@ -47,14 +41,8 @@ Public Class MainWindowTests
             Sub()
                 Dim main = Program.FirstStart("heslo1")
                 WaitForActivationCheck(main)
-                ' xdg-open hands the address to $BROWSER; this one only makes a folder named by it.
-                Dim opened = Path.Combine(Path.GetTempPath(), "gpc-browser" & Now.Ticks)
-                Environment.SetEnvironmentVariable("BROWSER", "mkdir -p " & opened & "/%s")
-                main.btnOffline.PerformClick()
-                Environment.SetEnvironmentVariable("BROWSER", Nothing)
-                Assert.True(Threading.SpinWait.SpinUntil(Function() Directory.Exists(Path.Combine(opened, "http:", "passcage.example")), 5000))
+                Assert.True(HandedOn("http://passcage.example", Sub() main.btnOffline.PerformClick()))
                 Assert.True(main.Visible)
-                Directory.Delete(opened, True)
             End Sub)
     End Sub
 

@@ -81,6 +81,25 @@ Module Program
         Return texts
     End Function
 
+    ''' <summary>Raises a timer's Tick as the timer itself does.</summary>
+    Sub Tick(ByVal timer As Windows.Forms.Timer)
+        GetType(Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action while xdg-open hands addresses to a $BROWSER that only makes a folder named by the
+    ''' address; gives back whether this address got there within 5 seconds.
+    ''' </summary>
+    Function HandedOn(ByVal address As String, ByVal act As Action) As Boolean
+        Dim opened = Path.Combine(Path.GetTempPath(), "gpc-browser" & Now.Ticks)
+        Environment.SetEnvironmentVariable("BROWSER", "mkdir -p " & opened & "/%s")
+        act()
+        Environment.SetEnvironmentVariable("BROWSER", Nothing)
+        Dim arrived = SpinWait.SpinUntil(Function() Directory.Exists(Path.Combine(opened, address.Replace("//", "/"))), 5000)
+        If arrived Then Directory.Delete(opened, True)
+        Return arrived
+    End Function
+
     ''' <summary>A first start in an empty data folder: the master password is set and the main window opens.</summary>
     Function FirstStart(ByVal password As String) As form_general
         MyProject.Forms.form_general = Nothing
